@@ -30,19 +30,18 @@ Partial Public Class mainMenu
     Friend WithEvents mnuRP002B_H As DevExpress.XtraBars.BarButtonItem
 
     ''' <summary>
-    ''' Class-level Dim fields are Private to this class. sqlconn has no instance here, so it is
-    ''' Nothing until assigned, and any use before then throws a NullReferenceException.
+    ''' Class-level Dim fields are Private to this class. sqlconn is the one connection that this
+    ''' form's queries share.
     ''' </summary>
-    Dim sqlconn As SqlConnection
+    Dim sqlconn As New SqlConnection
     ''' <summary>
     ''' depSqlStr is Private and Nothing until assigned. String concatenation treats Nothing as an
     ''' empty string, but calling a method on it throws.
     ''' </summary>
     Dim depSqlStr As String
     ''' <summary>
-    ''' DefaultLookAndFeel1 is declared without WithEvents, so no Handles clause can bind to it. It
-    ''' is also Nothing until created.
+    ''' DefaultLookAndFeel1 is declared without WithEvents, so no Handles clause can bind to it.
     ''' </summary>
-    Dim DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Dim DefaultLookAndFeel1 As New DevExpress.LookAndFeel.DefaultLookAndFeel
 
 End Class

@@ -1,0 +1,16 @@
+' Stand-in for Crystal Reports, written from the project's calls: the cached-report interface of the Cached* wrappers.
+Namespace CrystalDecisions.ReportSource
+
+    Public Interface ICachedReport
+        Property IsCacheable As Boolean
+        Property ShareDBLogonInfo As Boolean
+        Property CacheTimeOut As TimeSpan
+        Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String
+    End Interface
+
+    Public Class CachedReportConstants
+        Public Shared ReadOnly DEFAULT_TIMEOUT As TimeSpan = TimeSpan.FromMinutes(10)
+    End Class
+
+End Namespace
