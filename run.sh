@@ -10,7 +10,7 @@ dotnet build src/NORRIREX.vbproj -c Release -v q -nologo
 dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -v q -nologo
 
 bash db/start.sh
-dotnet stubs/SqlServer/bin/Release/net8.0/SqlServer.dll > /tmp/norrirex-sqlserver.log 2>&1 &
+dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll > /tmp/norrirex-sqlserver.log 2>&1 &
 standin=$!
 trap 'kill $standin 2>/dev/null || true; bash db/stop.sh || true' EXIT
 for _ in $(seq 1 50); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done

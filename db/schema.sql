@@ -472,8 +472,8 @@ BEGIN
   ORDER BY A.AC_CODE;
 END //
 
--- ASR11: assets with their type, filtered by each parameter that is not empty; dates as
--- 'yyyy-mm-dd'. BRANCH_CODE is this database (one branch per database).
+-- ASR11: assets with their type, filtered by each parameter that is not empty (BDATE/EDATE
+-- as yyyy-mm-dd); dates come back dd/mm/yyyy. BRANCH_CODE is this database (one per branch).
 CREATE PROCEDURE GET_ASSET_ALL_BRANCH(ASSET_TYPE VARCHAR(2), DEPARTMENT_CODE VARCHAR(3),
   AC_CODE_FROM VARCHAR(30), AC_CODE_TO VARCHAR(30), ASSET_CODE VARCHAR(30), BDATE VARCHAR(20),
   EDATE VARCHAR(20), DESTROY_FLAG VARCHAR(1), EMP_CODE VARCHAR(20))

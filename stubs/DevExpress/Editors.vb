@@ -107,7 +107,7 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ' A TextEdit with buttons (Windows Forms Buttons docked at its right side) that raise ButtonClick.
+    ' A TextEdit with buttons (bordered Labels docked at its right side) that raise ButtonClick.
     Public Class ButtonEdit
         Inherits TextEdit
 
@@ -140,15 +140,16 @@ Namespace DevExpress.XtraEditors
             _buttonsPanel.Controls.Clear()
             For Each eb As EditorButton In Properties.Buttons
                 If Not eb.Visible Then Continue For
-                Dim b As New Button()
+                Dim b As New Label()
                 b.Text = eb.DisplayText
                 b.Enabled = eb.Enabled
                 b.Margin = Padding.Empty
-                b.Padding = Padding.Empty
-                b.Font = New Font(FontFamily.GenericSansSerif, 7.0!)
-                b.TabStop = False
+                b.BorderStyle = BorderStyle.FixedSingle
+                b.TextAlign = ContentAlignment.MiddleCenter
+                b.BackColor = SystemColors.Control
+                b.ForeColor = SystemColors.ControlText
                 b.Height = Math.Max(ClientSize.Height, 16)
-                b.Width = If(eb.Width > 0, eb.Width, Math.Max(20, TextRenderer.MeasureText(b.Text, b.Font).Width + 10))
+                b.Width = If(eb.Width > 0, eb.Width, Math.Max(18, TextRenderer.MeasureText(b.Text, b.Font).Width + 8))
                 b.Tag = eb
                 b.Cursor = Cursors.Default
                 AddHandler b.Click, AddressOf ButtonClicked
@@ -157,7 +158,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub ButtonClicked(ByVal sender As Object, ByVal e As EventArgs)
-            OnButtonClick(CType(CType(sender, Button).Tag, EditorButton))
+            OnButtonClick(CType(CType(sender, Label).Tag, EditorButton))
         End Sub
 
         Protected Overridable Sub OnButtonClick(ByVal button As EditorButton)
@@ -218,11 +219,12 @@ Namespace DevExpress.XtraEditors
             ShowText(ValueText(_editValue))
         End Sub
 
-        ' Typed text is matched against the display texts when the editor is left.
+        ' Typed text is matched against the display texts when the editor is left, before Leave
+        ' is raised.
         Protected Overrides Sub TextTyped()
         End Sub
 
-        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             Dim view As DataView = Properties.Rows()
             If view IsNot Nothing AndAlso Text <> ValueText(_editValue) Then
                 Dim found As DataRowView = Nothing
@@ -235,7 +237,7 @@ Namespace DevExpress.XtraEditors
                     RefreshText()
                 End If
             End If
-            MyBase.OnValidating(e)
+            MyBase.OnLeave(e)
         End Sub
 
         ' The field of the row whose ValueMember equals EditValue.
@@ -379,6 +381,7 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _properties As New RepositoryItemComboBox()
         Private _editValue As Object
+        Private _silent As Boolean
 
         Public Event EditValueChanged As EventHandler
 
@@ -417,14 +420,18 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
-        ' Called from Properties.EndInit, when the designer has set the items and the style.
+        ' Called from Properties.EndInit, when the designer has set the items and the style; the
+        ' designer's value is shown without raising SelectedIndexChanged.
         Friend Sub PropertiesReady()
+            _silent = True
             If Properties.TextEditStyle <> TextEditStyles.Standard Then DropDownStyle = ComboBoxStyle.DropDownList
             ShowValue()
+            _silent = False
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             If SelectedIndex >= 0 Then _editValue = SelectedItem
+            If _silent Then Return
             MyBase.OnSelectedIndexChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
@@ -541,6 +548,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class ListBoxControl
         Inherits ListBox
+        Implements ISupportInitialize
 
         Public Sub New()
             Appearance = New AppearanceObject(Me)
@@ -548,6 +556,12 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As AppearanceObject
         Public Property HotTrackItems As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class ProgressBarControl

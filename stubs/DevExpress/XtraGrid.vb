@@ -176,7 +176,7 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
             MyBase.OnHandleCreated(e)
-            DataList()
+            If FindList() IsNot _bound Then Bind() Else RefreshLayout()
         End Sub
 
         Private Sub Grid_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Grid.CurrentCellChanged

@@ -382,6 +382,3 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     End Class
 
 End Namespace
-
-Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
-End Namespace

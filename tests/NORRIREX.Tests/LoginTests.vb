@@ -1,7 +1,7 @@
 Imports NORRIREX
 
 Public Class LoginTests
-    Private Shared ReadOnly ProgramFolder As String = IO.Path.GetDirectoryName(GetType(loginForm).Assembly.Location)
+    Private Shared ReadOnly ProgramFolder As String = AppDomain.CurrentDomain.BaseDirectory
 
     <Fact>
     Public Sub ServerListComesFromTheIniFile()
@@ -25,5 +25,42 @@ Public Class LoginTests
         Assert.Equal(0, login.cmbServerList.Properties.Items.Count)
         login.Close()
         Environment.CurrentDirectory = ProgramFolder
+    End Sub
+End Class
+
+Public Class LoginJobTests
+    <Fact>
+    Public Sub SeededUserLogsInAndTheMainMenuOpens()
+        Dim menu = LogIn("account", "acc123")
+        Assert.Equal("account", assetModule.LoginUser)
+        Assert.Equal("สมศรี บัญชี", assetModule.LoginName)
+        Assert.Equal("account", assetModule.UserDEP)
+        Assert.True(menu.Visible)
+        Assert.False(Global.NORRIREX.My.MyProject.Forms.loginForm.Visible)
+        menu.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefusedAndTheLoginStays()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim login As New loginForm
+        login.Show()
+        login.tbxUsername.Text = "account"
+        login.tbxPassword.Text = "wrong"
+        Assert.Equal({"รหัสผู้ใช้งานไม่ถูกต้อง ไม่สามารถเข้าสู่ระบบได้"}, Messages(Sub() login.btnLogin.PerformClick()))
+        Assert.True(login.Visible)
+        Assert.Equal("", login.tbxPassword.Text)
+        login.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EmptyUserNameIsCaughtBeforeAnyQuery()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim login As New loginForm
+        login.Show()
+        login.tbxPassword.Text = "acc123"
+        Assert.Equal({"กรุณากรอกชื่อผู้ใช้"}, Messages(Sub() login.btnLogin.PerformClick()))
+        Assert.True(login.Visible)
+        login.Close()
     End Sub
 End Class

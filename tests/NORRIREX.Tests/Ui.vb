@@ -25,6 +25,17 @@ Module Ui
         Return seen
     End Function
 
+    ''' <summary>Logs in through the login form as the program starts it; returns the main menu it opens.</summary>
+    Function LogIn(ByVal user As String, ByVal password As String) As NORRIREX.mainMenu
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim loginWindow As NORRIREX.loginForm = Global.NORRIREX.My.MyProject.Forms.loginForm
+        loginWindow.Show()
+        loginWindow.tbxUsername.Text = user
+        loginWindow.tbxPassword.Text = password
+        Assert.Empty(Messages(Sub() loginWindow.btnLogin.PerformClick()))
+        Return Global.NORRIREX.My.MyProject.Forms.mainMenu
+    End Function
+
     ''' <summary>Runs the action and returns the texts of the message boxes it shows, each answered OK.</summary>
     Function Messages(ByVal action As Action) As List(Of String)
         Return Answering(DialogResult.OK, action)
