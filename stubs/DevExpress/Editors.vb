@@ -494,6 +494,21 @@ Namespace DevExpress.XtraEditors
 
         Public Property SuperTip As SuperToolTip
 
+        ' Mono's CheckBox raises CheckStateChanged only when CheckState itself is set, not when
+        ' Checked is set or the box is clicked: raise it once for every change of state.
+        Private raisedState As CheckState = CheckState.Unchecked
+
+        Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
+            MyBase.OnCheckedChanged(e)
+            OnCheckStateChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnCheckStateChanged(ByVal e As EventArgs)
+            If CheckState = raisedState Then Return
+            raisedState = CheckState
+            MyBase.OnCheckStateChanged(e)
+        End Sub
+
         Public Property EditValue As Object
             Get
                 Return If(Checked, Properties.ValueChecked, Properties.ValueUnchecked)
@@ -577,15 +592,6 @@ Namespace DevExpress.XtraEditors
             Get
                 Return _properties
             End Get
-        End Property
-
-        Public Property Position As Integer
-            Get
-                Return Value
-            End Get
-            Set(ByVal v As Integer)
-                Value = v
-            End Set
         End Property
     End Class
 

@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress, written from the project's calls.
 ' DevExpress.XtraEditors.Repository (the editors' Properties), .Controls and .Mask: settings holders.
-' Settings that a Windows Forms control has (ReadOnly, PasswordChar, MaxLength, Caption,
+' Settings that a Windows Forms control has (ReadOnly, PasswordChar, CharacterCasing, Caption,
 ' Maximum...) are passed on to the editor that owns the settings.
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
@@ -265,7 +265,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItem
 
         Private _password As Char
-        Private _maxLength As Integer
         Private _casing As CharacterCasing = CharacterCasing.Normal
 
         Public ReadOnly Property Mask As New DevExpress.XtraEditors.Mask.MaskProperties()
@@ -278,16 +277,6 @@ Namespace DevExpress.XtraEditors.Repository
             Set(ByVal value As Char)
                 _password = value
                 If TypeOf Owner Is TextBox Then CType(Owner, TextBox).PasswordChar = value
-            End Set
-        End Property
-
-        Public Property MaxLength As Integer
-            Get
-                Return _maxLength
-            End Get
-            Set(ByVal value As Integer)
-                _maxLength = value
-                If TypeOf Owner Is TextBoxBase Then CType(Owner, TextBoxBase).MaxLength = If(value > 0, value, 32767)
             End Set
         End Property
 

@@ -9,7 +9,6 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Header As New AppearanceObject()
         Public ReadOnly Property HeaderActive As New AppearanceObject()
         Public ReadOnly Property HeaderHotTracked As New AppearanceObject()
-        Public ReadOnly Property PageClient As New AppearanceObject()
     End Class
 
     Public Class TabPageChangedEventArgs

@@ -124,7 +124,6 @@ Namespace DevExpress.Utils
         End Property
 
         Public Property UseImage As Boolean
-        Public Property UseBorderColor As Boolean
     End Class
 
     Public Class AppearanceObject
@@ -148,8 +147,6 @@ Namespace DevExpress.Utils
         Public ReadOnly Property Options As AppearanceOptions
         Public ReadOnly Property TextOptions As TextOptions
         Public Property Image As Image
-        Public Property BackColor2 As Color
-        Public Property BorderColor As Color
 
         Public Property Font As Font
             Get
@@ -231,7 +228,6 @@ Namespace DevExpress.LookAndFeel
 
     Public Class UserLookAndFeel
         Public Property SkinName As String = ""
-        Public Property UseDefaultLookAndFeel As Boolean = True
     End Class
 
     Public Class DefaultLookAndFeel

@@ -41,3 +41,26 @@ Module Ui
         Return Answering(DialogResult.OK, action)
     End Function
 End Module
+
+''' <summary>What a user does with the mouse and keyboard that code can't call directly.</summary>
+Module Keyboard
+    ''' <summary>Moves the focus out of the control, raising its Leave event.</summary>
+    Sub LeaveControl(ByVal control As Control)
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+End Module
+
+''' <summary>The program's database, read and set up the way its screens do.</summary>
+Module Database
+    Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using connection As New SqlClient.SqlConnection(assetModule.getSqlConnectionStr())
+            Dim command As New SqlClient.SqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Call New SqlClient.SqlDataAdapter(command).Fill(table)
+        End Using
+        Return table
+    End Function
+End Module
