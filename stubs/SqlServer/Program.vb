@@ -7,6 +7,8 @@ Module Program
 
     Public MariaDbPort As String = "3306"
     Public Trace As Boolean = False
+    ' The code page of the client's VARCHAR text (see TdsWriter.Collation).
+    Public Thai As Encoding
 
     ' Usage: SqlServer [port]. The port may also come from TDS_PORT; MariaDB's port from MARIADB_PORT.
     Sub Main(args As String())
@@ -15,6 +17,8 @@ Module Program
         If args.Length > 0 Then port = CInt(args(0))
         If Environment.GetEnvironmentVariable("MARIADB_PORT") <> "" Then MariaDbPort = Environment.GetEnvironmentVariable("MARIADB_PORT")
         Trace = Environment.GetEnvironmentVariable("TDS_TRACE") = "1"
+        Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)
+        Thai = Encoding.GetEncoding(874)
 
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         listener.Start()

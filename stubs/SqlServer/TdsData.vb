@@ -160,7 +160,7 @@ Public Class TdsReader
                 If bytes Is Nothing Then Return DBNull.Value
                 If binary Then Return bytes
                 If t = &HE7 Or t = &HEF Then Return Encoding.Unicode.GetString(bytes)
-                Return Encoding.Latin1.GetString(bytes)
+                Return Thai.GetString(bytes)
             Case &H23, &H63, &H22
                 ReadInt()
                 If t <> &H22 Then Pos += 5
@@ -170,7 +170,7 @@ Public Class TdsReader
                 Dim bytes As Byte() = ReadBytes(n)
                 If t = &H22 Then Return bytes
                 If t = &H63 Then Return Encoding.Unicode.GetString(bytes)
-                Return Encoding.Latin1.GetString(bytes)
+                Return Thai.GetString(bytes)
         End Select
         Throw New NotSupportedException("TDS parameter type 0x" & t.ToString("X2") & " is not handled by the stand-in")
     End Function
@@ -196,7 +196,8 @@ End Class
 Public Class TdsWriter
     Public Buf As New MemoryStream
 
-    Public Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    ' Thai (LCID 0x041E, sort id 0): the client sends VARCHAR text in code page 874.
+    Public Shared ReadOnly Collation As Byte() = {&H1E, &H4, &HD0, &H0, &H0}
 
     Public Sub WriteByte(b As Integer)
         Buf.WriteByte(CByte(b And &HFF))
