@@ -3,6 +3,7 @@
 #           ./run.sh start  starts the database and the SQL Server stand-in, builds and runs the program
 set -euo pipefail
 cd "$(dirname "$0")"
+root=$PWD
 export MONO_IOMAP=all
 mode=${1:-start}
 
@@ -10,7 +11,7 @@ dotnet build stubs/SqlServer/SqlServer.vbproj -c Release -v q -nologo
 bash db/start.sh
 dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll > /tmp/norrirex-sqlserver.log 2>&1 &
 standin=$!
-trap 'kill $standin 2>/dev/null || true; bash db/stop.sh || true' EXIT
+trap 'kill $standin 2>/dev/null || true; bash "$root/db/stop.sh" || true' EXIT
 for _ in $(seq 1 100); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.1; done
 
 if [ "$mode" = test ]; then
