@@ -5,17 +5,11 @@ Imports NORRIREX
 ' check, each opened from the main menu as the program does. Assets here use codes *-ZB*-*.
 Public Class DepreciationAndCheckTests
 
-    ' The first value a statement gives (Nothing for one that gives no rows).
-    Private Shared Function Sql(ByVal text As String, ParamArray values() As Object) As Object
-        Dim table As DataTable = Query(text, values)
-        Return If(table.Rows.Count > 0, table.Rows(0)(0), Nothing)
-    End Function
-
     ' A fresh asset ready for depreciation (DEPRE_FLAG '*'), optionally already processed as AS06 does.
     Private Shared Sub NewAsset(ByVal code As String, ByVal acCode As String, ByVal price As Decimal, ByVal life As Integer, ByVal begin As Date, ByVal processed As Boolean)
-        Sql("DELETE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = @p0", code)
-        Sql("DELETE FROM SOLDEVO_ITEM WHERE ASSET_CODE = @p0", code)
-        Sql("INSERT INTO SOLDEVO_ITEM (ASSET_CODE, ASSET_GROUP, ASSET_TYPE, AC_CODE, DESCRIPTION, QTY, PRICE, BUY_DATE, BEGIN_DATE, LIFE, DEPRE_FLAG) " &
+        Query("DELETE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = @p0", code)
+        Query("DELETE FROM SOLDEVO_ITEM WHERE ASSET_CODE = @p0", code)
+        Query("INSERT INTO SOLDEVO_ITEM (ASSET_CODE, ASSET_GROUP, ASSET_TYPE, AC_CODE, DESCRIPTION, QTY, PRICE, BUY_DATE, BEGIN_DATE, LIFE, DEPRE_FLAG) " &
             "VALUES (@p0, 'ZBGRP1', '5', @p1, 'ZB test asset', 1, @p2, @p3, @p3, @p4, '*')", code, acCode, price, begin, life)
         If processed Then
             Using conn As New SqlConnection(assetModule.getSqlConnectionStr())
@@ -29,27 +23,11 @@ Public Class DepreciationAndCheckTests
         End If
     End Sub
 
-    Private Shared Function OpenForm(Of T As Form)(ByVal open As Action) As T
-        open()
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
-
-    ' Clicks the main menu's menu entry that shows this bar item's caption.
-    Private Shared Sub ClickMenu(ByVal menu As mainMenu, ByVal caption As String)
-        Dim items = menu.Controls.OfType(Of MenuStrip)().SelectMany(Function(strip) AllItems(strip.Items))
-        items.First(Function(item) item.Text = caption).PerformClick()
-    End Sub
-
-    Private Shared Function AllItems(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
-        Dim found = items.OfType(Of ToolStripMenuItem)()
-        Return found.Concat(found.SelectMany(Function(item) AllItems(item.DropDownItems))).ToList()
-    End Function
-
     <Fact>
     Public Sub AS06RunsDepreciationForTheRangeAndRecordsThePeriod()
         Dim menu = LogIn("account", "acc123")
         NewAsset("2001-A01-ZBDEP6-0001", "ZB6-0001", 12000D, 5, #1/15/2020#, False)
-        Dim screen = OpenForm(Of AS06)(Sub() ClickMenu(menu, menu.mnuAS06.Caption))
+        Dim screen = OpenFromMenu(Of AS06)(menu, menu.mnuAS06)
         screen.tbxBEGIN_CODE.Text = "ZB6-0000"
         screen.tbxEND_CODE.Text = "ZB6-9999"
         LeaveControl(screen.tbxEND_CODE)
@@ -63,9 +41,9 @@ Public Class DepreciationAndCheckTests
         Assert.Single(shown)
         Assert.Equal("เสร็จสิ้นการประมวลผล", screen.lblRecord.Text)
         ' 12,000 over 60 months from January 2020: 200 a month, 2,400 a year, 2020 to 2024.
-        Assert.Equal(5L, CLng(Sql("SELECT COUNT(*) FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2001-A01-ZBDEP6-0001' AND AC_DEPRE = 2400 AND DP1 = 200 AND DP12 = 200")))
-        Assert.Equal(2024, CInt(Sql("SELECT MAX(DEPRE_YEAR) FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2001-A01-ZBDEP6-0001'")))
-        Assert.Equal("account", Sql("SELECT USER_ID FROM CS_DEPRE_MONTH_YEAR WHERE DP_MONTH = @p0 AND DP_YEAR = @p1", Date.Today.ToString("MM"), Date.Today.ToString("yyyy")))
+        Assert.Equal(5L, CLng(Scalar("SELECT COUNT(*) FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2001-A01-ZBDEP6-0001' AND AC_DEPRE = 2400 AND DP1 = 200 AND DP12 = 200")))
+        Assert.Equal(2024, CInt(Scalar("SELECT MAX(DEPRE_YEAR) FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2001-A01-ZBDEP6-0001'")))
+        Assert.Equal("account", Scalar("SELECT USER_ID FROM CS_DEPRE_MONTH_YEAR WHERE DP_MONTH = @p0 AND DP_YEAR = @p1", Date.Today.ToString("MM"), Date.Today.ToString("yyyy")))
         ' Processed assets are no longer offered.
         LeaveControl(screen.tbxBEGIN_CODE)
         Assert.False(screen.btnUpdate.Enabled)
@@ -76,10 +54,10 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AS06RefusesAPeriodBeforeTheLastOneProcessed()
         Dim menu = LogIn("account", "acc123")
-        Sql("INSERT INTO CS_DEPRE_MONTH_YEAR SELECT @p0, @p1, 'account', NOW(), '*' FROM CS_USER WHERE ID = 'account' " &
+        Query("INSERT INTO CS_DEPRE_MONTH_YEAR SELECT @p0, @p1, 'account', NOW(), '*' FROM CS_USER WHERE ID = 'account' " &
             "AND NOT EXISTS (SELECT 1 FROM CS_DEPRE_MONTH_YEAR WHERE DP_MONTH = @p0 AND DP_YEAR = @p1)", Date.Today.ToString("MM"), Date.Today.ToString("yyyy"))
-        Dim latest As String = CStr(Sql("SELECT MAX(CONCAT(DP_YEAR, DP_MONTH)) FROM CS_DEPRE_MONTH_YEAR"))
-        Dim screen = OpenForm(Of AS06)(Sub() ClickMenu(menu, menu.mnuAS06.Caption))
+        Dim latest As String = CStr(Scalar("SELECT MAX(CONCAT(DP_YEAR, DP_MONTH)) FROM CS_DEPRE_MONTH_YEAR"))
+        Dim screen = OpenFromMenu(Of AS06)(menu, menu.mnuAS06)
         screen.tbxDEPRE_DATE.Text = "15/01/2000"
 
         Dim shown = Messages(Sub() LeaveControl(screen.tbxDEPRE_DATE))
@@ -94,16 +72,16 @@ Public Class DepreciationAndCheckTests
     Public Sub AS05MarksAnAssetSoldInJuneClosedAndDropsItsLaterMonths()
         Dim menu = LogIn("account", "acc123")
         NewAsset("2101-A01-ZBDEP5-0001", "ZB5-0001", 12000D, 1, #1/1/2021#, True)
-        Sql("UPDATE SOLDEVO_ITEM SET END_DATE = '2021-06-30' WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'")
-        Dim screen = OpenForm(Of AS05)(Sub() ClickMenu(menu, menu.mnuAS05.Caption))
+        Query("UPDATE SOLDEVO_ITEM SET END_DATE = '2021-06-30' WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'")
+        Dim screen = OpenFromMenu(Of AS05)(menu, menu.mnuAS05)
         screen.tbxMONTH.Text = Date.Today.Month.ToString()
         screen.tbxYear.Text = Date.Today.Year.ToString()
 
         Dim shown = Messages(Sub() screen.btnProcess.PerformClick())
 
         Assert.Equal({"ปรับปรุงสถานะทรัพย์สินเรียบร้อยแล้ว"}, shown)
-        Assert.Equal("@", Sql("SELECT STATUS FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'"))
-        Assert.Equal(6000D, CDec(Sql("SELECT AC_DEPRE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'")))
+        Assert.Equal("@", Scalar("SELECT STATUS FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'"))
+        Assert.Equal(6000D, CDec(Scalar("SELECT AC_DEPRE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2101-A01-ZBDEP5-0001'")))
         screen.Close()
         menu.Hide()
     End Sub
@@ -111,7 +89,7 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AS05RefusesAnEmptyMonth()
         Dim menu = LogIn("account", "acc123")
-        Dim screen = OpenForm(Of AS05)(Sub() ClickMenu(menu, menu.mnuAS05.Caption))
+        Dim screen = OpenFromMenu(Of AS05)(menu, menu.mnuAS05)
         screen.tbxYear.Text = "2021"
         Assert.Equal({"กรุณากรอกเดือน"}, Messages(Sub() screen.btnProcess.PerformClick()))
         screen.Close()
@@ -122,7 +100,7 @@ Public Class DepreciationAndCheckTests
     Public Sub AS08EditsAMonthRecomputesTheTotalsAndSaves()
         Dim menu = LogIn("account", "acc123")
         NewAsset("2201-A01-ZBDEP8-0001", "ZB8-0001", 12000D, 1, #1/1/2022#, True)
-        Dim screen = OpenForm(Of AS08)(Sub() ClickMenu(menu, menu.mnuAS08.Caption))
+        Dim screen = OpenFromMenu(Of AS08)(menu, menu.mnuAS08)
         screen.tbxAccode.Text = "ZB8-0001"
         screen.btnView.PerformClick()
         Assert.Equal(1, screen.AdvBandedGridView1.RowCount)
@@ -136,7 +114,7 @@ Public Class DepreciationAndCheckTests
         Assert.Equal(11500D, CDec(screen.TbxTotalDepre.EditValue))
 
         Assert.Equal({"บันทึกข้อมูลเรียบร้อยแล้ว"}, Messages(Sub() screen.btnSave.PerformClick()))
-        Assert.Equal(11500D, CDec(Sql("SELECT AC_DEPRE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2201-A01-ZBDEP8-0001' AND DP3 = 500")))
+        Assert.Equal(11500D, CDec(Scalar("SELECT AC_DEPRE FROM SOLDEVO_DEPRE WHERE ASSET_CODE = '2201-A01-ZBDEP8-0001' AND DP3 = 500")))
         screen.Close()
         menu.Hide()
     End Sub
@@ -144,7 +122,7 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AS08RefusesAnEmptyAccountCode()
         Dim menu = LogIn("account", "acc123")
-        Dim screen = OpenForm(Of AS08)(Sub() ClickMenu(menu, menu.mnuAS08.Caption))
+        Dim screen = OpenFromMenu(Of AS08)(menu, menu.mnuAS08)
         Assert.Equal({"กรุณากรอกรหัสบัญชีที่ต้องการแก้ไขค่าเสื่อมราคา"}, Messages(Sub() screen.btnView.PerformClick()))
         screen.Close()
         menu.Hide()
@@ -153,10 +131,10 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AS09ListsAnAccountCodeWhoseBookedDepreciationDiffers()
         Dim menu = LogIn("account", "acc123")
-        Dim year As Integer = CInt(Sql("SELECT IFNULL(MAX(DP_YEAR), YEAR(CURDATE())) FROM CS_DEPRE_MONTH_YEAR"))
+        Dim year As Integer = CInt(Scalar("SELECT IFNULL(MAX(DP_YEAR), YEAR(CURDATE())) FROM CS_DEPRE_MONTH_YEAR"))
         NewAsset("2301-A01-ZBDEP9-0001", "ZB9-0001", 12000D, 1, New Date(year, 1, 1), True)
-        Sql("UPDATE SOLDEVO_DEPRE SET DP3 = 700 WHERE ASSET_CODE = '2301-A01-ZBDEP9-0001'")
-        Dim screen = OpenForm(Of CheckACC_ASSET)(Sub() ClickMenu(menu, menu.mnuAS09.Caption))
+        Query("UPDATE SOLDEVO_DEPRE SET DP3 = 700 WHERE ASSET_CODE = '2301-A01-ZBDEP9-0001'")
+        Dim screen = OpenFromMenu(Of CheckACC_ASSET)(menu, menu.mnuAS09)
         screen.tbxMonth.Text = "3"
 
         Assert.Empty(Messages(Sub() screen.btnView.PerformClick()))
@@ -171,7 +149,7 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AS09RefusesAnEmptyMonth()
         Dim menu = LogIn("account", "acc123")
-        Dim screen = OpenForm(Of CheckACC_ASSET)(Sub() ClickMenu(menu, menu.mnuAS09.Caption))
+        Dim screen = OpenFromMenu(Of CheckACC_ASSET)(menu, menu.mnuAS09)
         Assert.Equal({"กรุณากรอกเดือนที่ต้องการตรวจสอบค่าเสื่อมระหว่างโปรแกรม Account และโปรแกรม Asset"}, Messages(Sub() screen.btnView.PerformClick()))
         screen.Close()
         menu.Hide()
@@ -180,13 +158,13 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AST01LoadsACountChecksItAndSavesIt()
         Dim menu = LogIn("account", "acc123")
-        Sql("DELETE FROM SOLDEVO_CHECK WHERE ASSET_CODE LIKE '%-ZBCHK1-%'")
+        Query("DELETE FROM SOLDEVO_CHECK WHERE ASSET_CODE LIKE '%-ZBCHK1-%'")
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "norrirex-ast01.xml")
         IO.File.WriteAllText(file, "<NewDataSet>" &
             "<SOLDEVO><ASSET_CODE>2401-A01-ZBCHK1-0001</ASSET_CODE><DEPARTMENT>A01</DEPARTMENT><CHECKER>E0002</CHECKER><STATUS>ปกติ</STATUS></SOLDEVO>" &
             "<SOLDEVO><ASSET_CODE>2401-A01-ZBCHK1-0002</ASSET_CODE><DEPARTMENT>A01</DEPARTMENT><CHECKER>E0002</CHECKER><STATUS>ชำรุด</STATUS></SOLDEVO>" &
             "</NewDataSet>")
-        Dim screen = OpenForm(Of AST01)(Sub() ClickMenu(menu, menu.mnuAST01.Caption))
+        Dim screen = OpenFromMenu(Of AST01)(menu, menu.mnuAST01)
         screen.TbeBrowse.Text = file
 
         Assert.Empty(Messages(Sub() screen.BtnLoadXML.PerformClick()))
@@ -196,7 +174,7 @@ Public Class DepreciationAndCheckTests
         Assert.Equal({"บันทึกข้อมูลเรียบร้อยแล้ว"}, Messages(Sub() screen.btnSave.PerformClick()))
 
         Assert.Equal(0, screen.DataTable1.Rows.Count)
-        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM SOLDEVO_CHECK WHERE ASSET_CODE LIKE '%-ZBCHK1-%' AND USER_ID = 'account' AND INPUT_DATE = CURDATE()")))
+        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM SOLDEVO_CHECK WHERE ASSET_CODE LIKE '%-ZBCHK1-%' AND USER_ID = 'account' AND INPUT_DATE = CURDATE()")))
         screen.Close()
         menu.Hide()
     End Sub
@@ -204,7 +182,7 @@ Public Class DepreciationAndCheckTests
     <Fact>
     Public Sub AST01RefusesToLoadWithoutAFile()
         Dim menu = LogIn("account", "acc123")
-        Dim screen = OpenForm(Of AST01)(Sub() ClickMenu(menu, menu.mnuAST01.Caption))
+        Dim screen = OpenFromMenu(Of AST01)(menu, menu.mnuAST01)
         Assert.Equal({"Please select XML File first."}, Messages(Sub() screen.BtnLoadXML.PerformClick()))
         screen.Close()
         menu.Hide()

@@ -35,7 +35,6 @@ Public Class LoginJobTests
         Assert.Equal("account", assetModule.LoginUser)
         Assert.Equal("สมศรี บัญชี", assetModule.LoginName)
         Assert.Equal("account", assetModule.UserDEP)
-        Assert.True(menu.Visible)
         Assert.False(Global.NORRIREX.My.MyProject.Forms.loginForm.Visible)
         menu.Hide()
     End Sub

@@ -118,9 +118,7 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub ANormalUserWorksOnlyInTheOwnDepartment()
-        LogIn("normal", "nor123")
-        Dim screen As New mainMenu
-        screen.Show()
+        Dim screen = LogIn("normal", "nor123")
         Assert.Equal("normal", assetModule.UserDEP)
         Assert.Equal("P01", screen.LueDepartCode.EditValue)
         Assert.False(screen.TbxACCode.Enabled)

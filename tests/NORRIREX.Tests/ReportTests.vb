@@ -17,15 +17,6 @@ Public Class ReportTests
               "('RPT01', 'RPT', '5', '1250-RPT', 'Report test desk', '2009-03-05'), ('RPT02', 'RPT', '5', '1250-RPT', 'Report test chair', '2010-07-01')")
     End Sub
 
-    ''' <summary>Clicks the menu entry that shows the bar item, as a user does.</summary>
-    Private Shared Sub ClickMenu(ByVal form As Form, ByVal item As DevExpress.XtraBars.BarItem)
-        Descendants(form).OfType(Of ToolStrip)().SelectMany(Function(s) Entries(s.Items)).First(Function(mi) mi.Text = item.Caption).PerformClick()
-    End Sub
-
-    Private Shared Function Entries(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
-        Return items.OfType(Of ToolStripMenuItem)().SelectMany(Function(mi) {mi}.Concat(Entries(mi.DropDownItems)))
-    End Function
-
     Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
@@ -46,10 +37,6 @@ Public Class ReportTests
             watch.Stop()
         End Try
     End Sub
-
-    Private Shared Function Opened(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
 
     ''' <summary>Runs the action, which opens a modal XtraReport preview; returns its label text and rows, and closes it.</summary>
     Private Shared Function Preview(ByVal action As Action) As Tuple(Of String, DataTable)
@@ -73,9 +60,9 @@ Public Class ReportTests
 
     Private Shared Function ReportViewerFor(ByVal menuItem As Func(Of mainMenu, DevExpress.XtraBars.BarItem)) As ReportViewerForm
         Dim menu = LogIn("account", "acc123")
-        ClickMenu(menu, menuItem(menu))
+        Dim form = OpenFromMenu(Of ReportViewerForm)(menu, menuItem(menu))
         menu.Hide()
-        Return Opened(Of ReportViewerForm)()
+        Return form
     End Function
 
     Private Shared Sub TypeParameter(ByVal viewer As ReportViewer, ByVal paramId As String, ByVal value As String)
@@ -114,8 +101,7 @@ Public Class ReportTests
         Dim first = ReportViewerFor(Function(m) m.mnuASR01)
         Dim reports = CType(first.MdiParent, reportMainMenu)
         first.Close()
-        ClickMenu(reports, reports.mnuAsset)
-        Dim form = Opened(Of reportForm)()
+        Dim form = OpenFromMenu(Of reportForm)(reports, reports.mnuAsset)
         Assert.Equal("รายงานทะเบียนทรัพย์สิน", form.lblReportHeader.Text)
         form.GridView1.SetRowCellValue(form.DataTable1.Rows.IndexOf(form.DataTable1.Select("PARAM_ID = 'BDate'")(0)), form.colDEFAULT, "05/03/2009")
         Assert.Empty(Messages(Sub() form.SimpleButton1.PerformClick()))
@@ -131,9 +117,8 @@ Public Class ReportTests
     <Fact>
     Public Sub AST02ViewsItsReportWithTheStockDate()
         Dim menu = LogIn("account", "acc123")
-        ClickMenu(menu, menu.mnuAST02)
+        Dim form = OpenFromMenu(Of AST02)(menu, menu.mnuAST02)
         menu.Hide()
-        Dim form = Opened(Of AST02)()
         form.TbxStockDate.Text = "05/03/2009"
         Assert.Empty(Messages(Sub() form.BtnViewReport.PerformClick()))
         Assert.Equal({"Report: AST02_Report (AST02_Report.rpt)", "@DEP_CODE = 0", "@STOCK_DATE = 2009-03-05"},
@@ -145,9 +130,8 @@ Public Class ReportTests
     Public Sub ASR11ListsTheAssetsFromTheProcedureAndPrintsThem()
         Dim menu = LogIn("account", "acc123")
         SeedAssets()
-        ClickMenu(menu, menu.mnuASR11)
+        Dim form = OpenFromMenu(Of ASR11)(menu, menu.mnuASR11)
         menu.Hide()
-        Dim form = Opened(Of ASR11)()
         form.TbxAssetCode.Text = "RPT0"
         form.TbxBuyDateFrom.Text = "01/01/2010"
         Assert.Empty(Messages(Sub() form.BtnSearch.PerformClick()))
@@ -170,9 +154,8 @@ Public Class ReportTests
     Public Sub AS04PrintsBarcodeA4AndSingleStickers()
         Dim menu = LogIn("account", "acc123")
         SeedAssets()
-        ClickMenu(menu, menu.mnuAS04)
+        Dim form = OpenFromMenu(Of AS04)(menu, menu.mnuAS04)
         menu.Hide()
-        Dim form = Opened(Of AS04)()
         form.LueAssetGroup.Text = "RPT"
 
         ' The designer hides the Crystal sticker page (PageVisible = False); shown here to reach its Code 128 path.

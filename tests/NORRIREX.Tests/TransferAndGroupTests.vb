@@ -13,11 +13,6 @@ Public Class TransferAndGroupTests
         Return "EV-01" & dep & "-" & group & "-" & n.ToString("0000")
     End Function
 
-    ''' <summary>The first value a query gives.</summary>
-    Private Shared Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
-        Return Query(sql, values).Rows(0)(0)
-    End Function
-
     ''' <summary>A group of type 3 with one asset per department given, after removing what an earlier run left.</summary>
     Private Shared Sub Arrange(ByVal group As String, ByVal ParamArray deps() As String)
         Query("DELETE FROM SOLDEVO_ITEM WHERE ASSET_GROUP = @p0", group)
@@ -32,14 +27,9 @@ Public Class TransferAndGroupTests
     ''' <summary>Clicks the screen's entry in the main menu and returns the screen it opened.</summary>
     Private Shared Function Open(Of T As Form)(ByVal entry As Func(Of mainMenu, DevExpress.XtraBars.BarItem)) As T
         Dim menu = Global.NORRIREX.My.MyProject.Forms.mainMenu
-        Dim items = menu.Controls.OfType(Of MenuStrip)().SelectMany(Function(strip) AllItems(strip.Items))
-        Assert.Empty(Messages(Sub() items.First(Function(item) item.Text = entry(menu).Caption).PerformClick()))
-        Return Application.OpenForms.OfType(Of T)().Last()
-    End Function
-
-    Private Shared Function AllItems(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
-        Dim found = items.OfType(Of ToolStripMenuItem)()
-        Return found.Concat(found.SelectMany(Function(item) AllItems(item.DropDownItems))).ToList()
+        Dim screen As T = Nothing
+        Assert.Empty(Messages(Sub() screen = OpenFromMenu(Of T)(menu, entry(menu))))
+        Return screen
     End Function
 
     ''' <summary>Moves the focus into the control and out again, as a user tabbing through it.</summary>

@@ -25,7 +25,7 @@ Module Ui
         Return seen
     End Function
 
-    ''' <summary>Logs in through the login form as the program starts it; returns the main menu it opens.</summary>
+    ''' <summary>Logs in through the login form as the program starts it; returns the main menu it opens, loaded for this user.</summary>
     Function LogIn(ByVal user As String, ByVal password As String) As NORRIREX.mainMenu
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim loginWindow As NORRIREX.loginForm = Global.NORRIREX.My.MyProject.Forms.loginForm
@@ -33,12 +33,35 @@ Module Ui
         loginWindow.tbxUsername.Text = user
         loginWindow.tbxPassword.Text = password
         Assert.Empty(Messages(Sub() loginWindow.btnLogin.PerformClick()))
-        Return Global.NORRIREX.My.MyProject.Forms.mainMenu
+        Dim opened As NORRIREX.mainMenu = Global.NORRIREX.My.MyProject.Forms.mainMenu
+        Assert.True(opened.Visible)
+        opened.Hide()
+        ' The program loads its main menu once, for the user of its one login: each login here
+        ' stands for a new start, so a new main menu is set up by its Load for this user.
+        Dim menu As New NORRIREX.mainMenu
+        menu.Show()
+        Return menu
     End Function
 
     ''' <summary>Runs the action and returns the texts of the message boxes it shows, each answered OK.</summary>
     Function Messages(ByVal action As Action) As List(Of String)
         Return Answering(DialogResult.OK, action)
+    End Function
+
+    ''' <summary>Clicks the entry of the form's menu strips that shows the bar item's caption, as a user does.</summary>
+    Sub ClickMenu(ByVal form As Form, ByVal item As DevExpress.XtraBars.BarItem)
+        form.Controls.OfType(Of MenuStrip)().SelectMany(Function(strip) MenuEntries(strip.Items)).First(Function(entry) entry.Text = item.Caption).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the form's menu entry for the bar item and returns the screen of that type it opened.</summary>
+    Function OpenFromMenu(Of T As Form)(ByVal form As Form, ByVal item As DevExpress.XtraBars.BarItem) As T
+        ClickMenu(form, item)
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>The menu entries with those of their drop-downs, in menu order.</summary>
+    Private Function MenuEntries(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripMenuItem)
+        Return items.OfType(Of ToolStripMenuItem)().SelectMany(Function(entry) {entry}.Concat(MenuEntries(entry.DropDownItems)))
     End Function
 End Module
 
@@ -62,5 +85,11 @@ Module Database
             Call New SqlClient.SqlDataAdapter(command).Fill(table)
         End Using
         Return table
+    End Function
+
+    ''' <summary>The first value the query gives; Nothing when it gives no rows.</summary>
+    Function Scalar(ByVal sql As String, ParamArray values() As Object) As Object
+        Dim table As DataTable = Query(sql, values)
+        Return If(table.Rows.Count > 0, table.Rows(0)(0), Nothing)
     End Function
 End Module
