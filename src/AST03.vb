@@ -87,8 +87,9 @@ Public Class AST03
             Exit Sub
         End If
 
-        ' Parameters pile up in pfs on every click until Clear replaces the collection. A blank
-        ' department code is sent as "0" so the parameter always has a value.
+        ' The last view's parameters are cleared first. A blank department code is sent as "0" so
+        ' the parameter always has a value.
+        ClearReport()
         AddParameterWithValue("@DEP_CODE", IIf(TbxDepCode.Text.Trim = "", "0", TbxDepCode.Text.Trim))
         AddParameterWithValue("@STOCK_DATE", ThDate2DBDate(TbxStockDate.Text.Trim))
 

@@ -98,6 +98,7 @@ Public Class AST04
         End If
 
         ' A blank department code is sent as "0", never as an empty string.
+        Call ClearReport()
         Call AddParameterWithValue("@DEP_CODE", IIf(Me.TbxDepCode.Text.Trim = "", "0", Me.TbxDepCode.Text.Trim))
         Call AddParameterWithValue("@STOCK_DATE", ThDate2DBDate(Me.TbxStockDate.Text.Trim))
 

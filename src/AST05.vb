@@ -102,6 +102,7 @@ Public Class AST05
             MessageBox.Show("กรุณากรอก [Stock Date]", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ' With no department code entered, "0" is sent in its place.
+            ClearReport()
             AddParameterWithValue("@DEP_CODE", IIf(TbxDepCode.Text.Trim = "", "0", TbxDepCode.Text.Trim))
             ' The mask only allows dd/MM/yyyy in shape, with day 01-31 and month 01-12; it does
             ' not check the day against the month.

@@ -385,8 +385,17 @@ Namespace DevExpress.XtraEditors
 
         Public Event EditValueChanged As EventHandler
 
+        ' Mono's ComboBox draws no text for Thai items, so the items are drawn here.
         Public Sub New()
             _properties.Owner = Me
+            DrawMode = DrawMode.OwnerDrawFixed
+        End Sub
+
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemComboBox

@@ -403,6 +403,11 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
 
+        ' Whether a cell's value is ValueChecked.
+        Friend Function IsChecked(ByVal value As Object) As Boolean
+            Return Convert.ToString(value) = Convert.ToString(ValueChecked)
+        End Function
+
         Public Property Caption As String
             Get
                 Return _caption

@@ -2,6 +2,7 @@
 ' DevExpress.XtraGrid.GridControl: a UserControl holding a DataGridView that shows the rows of
 ' DataSource (a DataTable, a DataView, or a DataSet with DataMember) through its MainView.
 Imports System.ComponentModel
+Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
 
@@ -125,7 +126,8 @@ Namespace DevExpress.XtraGrid
                 Grid.AutoGenerateColumns = cols Is Nothing OrElse view.Columns.Count = 0
                 If Not Grid.AutoGenerateColumns Then
                     For Each col As GridColumn In cols
-                        Dim c As New DataGridViewTextBoxColumn
+                        ' A check edit column shows check boxes (Grid_CellPainting), which a click toggles (Grid_CellClick).
+                        Dim c As New DataGridViewTextBoxColumn With {.ReadOnly = TypeOf col.ColumnEdit Is RepositoryItemCheckEdit}
                         c.Tag = col
                         c.Name = col.Name
                         c.DataPropertyName = col.FieldName
@@ -199,6 +201,33 @@ Namespace DevExpress.XtraGrid
             If _syncing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse _mainView Is Nothing Then Return
             Dim col As GridColumn = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
             CType(_mainView, ColumnView).RaiseCellValueChanged(e.RowIndex, col, Grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+        End Sub
+
+        ' The check edit of the cell's column, or Nothing.
+        Private Function CheckEditAt(ByVal columnIndex As Integer) As RepositoryItemCheckEdit
+            If columnIndex < 0 Then Return Nothing
+            Dim col As GridColumn = TryCast(Grid.Columns(columnIndex).Tag, GridColumn)
+            Return If(col Is Nothing, Nothing, TryCast(col.ColumnEdit, RepositoryItemCheckEdit))
+        End Function
+
+        ' Mono's own check box cells show only Boolean values, so the box is drawn here.
+        Private Sub Grid_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles Grid.CellPainting
+            Dim check As RepositoryItemCheckEdit = CheckEditAt(e.ColumnIndex)
+            If check Is Nothing OrElse e.RowIndex < 0 Then Return
+            e.PaintBackground(e.CellBounds, True)
+            Dim box As New Rectangle(e.CellBounds.X + (e.CellBounds.Width - 13) \ 2, e.CellBounds.Y + (e.CellBounds.Height - 13) \ 2, 13, 13)
+            ControlPaint.DrawCheckBox(e.Graphics, box, If(check.IsChecked(e.Value), ButtonState.Checked, ButtonState.Normal))
+            e.Handled = True
+        End Sub
+
+        ' A click in a check box cell sets the row's value to the edit's ValueChecked or ValueUnchecked.
+        Private Sub Grid_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Grid.CellClick
+            Dim check As RepositoryItemCheckEdit = CheckEditAt(e.ColumnIndex)
+            Dim view As ColumnView = TryCast(_mainView, ColumnView)
+            If check Is Nothing OrElse e.RowIndex < 0 OrElse view Is Nothing Then Return
+            Dim col As GridColumn = CType(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            If Not view.CanEdit(col) Then Return
+            view.SetRowCellValue(e.RowIndex, col, If(check.IsChecked(view.GetRowCellValue(e.RowIndex, col)), check.ValueUnchecked, check.ValueChecked))
         End Sub
 
         Private Sub Grid_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Grid.Click

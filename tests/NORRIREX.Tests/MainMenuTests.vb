@@ -63,7 +63,7 @@ Public Class MainMenuTests
     Public Sub AnAssetTickedInTheGridIsDeleted()
         NewAsset("2412-A01-TST001-0001")
         NewAsset("2412-A01-TST001-0002")
-        menu.GridView1.SetRowCellValue(0, "DELETE_FLAG", "*")
+        ClickCell(menu.gridControl1, 0, "DELETE_FLAG")
         Assert.Equal({"ต้องการลบข้อมูลนี้หรือไม่", "ลบข้อมูลเรียบร้อยแล้ว"}, Answering(DialogResult.Yes, Sub() menu.BtnDel.PerformClick()))
         Assert.Equal({"2412-A01-TST001-0002"}, Query("SELECT ASSET_CODE FROM SOLDEVO_ITEM WHERE ASSET_GROUP = 'TST001'").Rows.Cast(Of DataRow).Select(Function(row) row(0).ToString()))
         Assert.Equal(1, menu.GridView1.RowCount)

@@ -1,6 +1,6 @@
 Imports NORRIREX
 
-''' <summary>The report paths: ReportViewerForm, reportForm, AST02, ASR11 and the AS04 stickers.</summary>
+''' <summary>The report paths: ReportViewerForm, reportForm, AST02-AST05, ASR11 and the AS04 stickers.</summary>
 Public Class ReportTests
 
     ' Group RPT with two assets of its own; Code 128 (set B) of their codes worked out by hand:
@@ -115,15 +115,24 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub AST02ViewsItsReportWithTheStockDate()
+    Public Sub AST02To05ViewTheirReportWithOnlyTheLastDepartmentAndStockDate()
         Dim menu = LogIn("account", "acc123")
-        Dim form = OpenFromMenu(Of AST02)(menu, menu.mnuAST02)
+        Dim forms As Form() = {OpenFromMenu(Of AST02)(menu, menu.mnuAST02), OpenFromMenu(Of AST03)(menu, menu.mnuAST03),
+                               OpenFromMenu(Of AST04)(menu, menu.mnuAST04), OpenFromMenu(Of AST05)(menu, menu.mnuAST05)}
         menu.Hide()
-        form.TbxStockDate.Text = "05/03/2009"
-        Assert.Empty(Messages(Sub() form.BtnViewReport.PerformClick()))
-        Assert.Equal({"Report: AST02_Report (AST02_Report.rpt)", "@DEP_CODE = 0", "@STOCK_DATE = 2009-03-05"},
-                     form.CrystalReportViewer1.ReportText.Lines)
-        form.Close()
+        For Each form In forms
+            Dim find = Function(name As String) form.Controls.Find(name, True)(0)
+            Dim viewer = CType(find("CrystalReportViewer1"), CrystalDecisions.Windows.Forms.CrystalReportViewer)
+            find("TbxDepCode").Text = "S01"
+            find("TbxStockDate").Text = "15/12/2026"
+            Assert.Empty(Messages(Sub() CType(find("BtnViewReport"), Button).PerformClick()))
+            find("TbxDepCode").Text = ""
+            find("TbxStockDate").Text = "05/03/2009"
+            Assert.Empty(Messages(Sub() CType(find("BtnViewReport"), Button).PerformClick()))
+            Assert.Equal({"Report: " & form.Name & "_Report (" & form.Name & "_Report.rpt)", "@DEP_CODE = 0", "@STOCK_DATE = 2009-03-05"},
+                         viewer.ReportText.Lines)
+            form.Close()
+        Next
     End Sub
 
     <Fact>

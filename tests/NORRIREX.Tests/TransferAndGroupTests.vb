@@ -168,7 +168,7 @@ Public Class TransferAndGroupTests
         Dim screen = Open(Of AS03)(Function(m) m.mnuAS03)
         screen.LueAssetGroup.Text = "TSA3C1"
         Assert.Empty(Messages(Sub() screen.btnSearch.PerformClick()))
-        screen.GridView1.SetRowCellValue(1, "CHECK_FLAG", "*")
+        ClickCell(screen.gridControl1, 1, "CHECK_FLAG")
         Assert.Equal({"บันทึกข้อมูลเรียบร้อย"}, Messages(Sub() screen.btnCheck.PerformClick()))
         Assert.Equal(DBNull.Value, Scalar("SELECT CHECK_FLAG FROM SOLDEVO_ITEM WHERE ASSET_CODE = @p0", Code("A01", "TSA3C1", 1)))
         Assert.Equal("*", Scalar("SELECT CHECK_FLAG FROM SOLDEVO_ITEM WHERE ASSET_CODE = @p0", Code("P01", "TSA3C1", 2)))
@@ -200,7 +200,7 @@ Public Class TransferAndGroupTests
     <Fact>
     Public Sub AS07_CancelsOneTransferAndRedirectsTheOther()
         Dim screen = OpenTransfers("TSA7C1")
-        screen.GridView1.SetRowCellValue(0, "CANCEL", "*")
+        ClickCell(screen.GridControl1, 0, "CANCEL")
         screen.GridView1.SetRowCellValue(1, "TRANSFER_TO", "P01")
         Assert.Equal({"แก้ไขข้อมูลการโอนทรัพย์สินเรียบร้อย"}, Messages(Sub() screen.btnSave.PerformClick()))
         Assert.Equal("|", Scalar("SELECT CONCAT(IFNULL(TRANS_FLAG, ''), '|', IFNULL(TRANSFER_TO, '')) FROM SOLDEVO_ITEM WHERE ASSET_CODE = @p0", Code("A01", "TSA7C1", 1)))

@@ -71,6 +71,16 @@ Module Keyboard
     Sub LeaveControl(ByVal control As Control)
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
+
+    ''' <summary>Clicks with the mouse the middle of the grid's cell in the row and the column of the field.</summary>
+    Sub ClickCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal row As Integer, ByVal field As String)
+        Dim cells = grid.Controls.OfType(Of DataGridView)().Single()
+        Dim box = cells.GetCellDisplayRectangle(cells.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.DataPropertyName = field).Index, row, False)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cells, {click})
+        Next
+    End Sub
 End Module
 
 ''' <summary>The program's database, read and set up the way its screens do.</summary>
