@@ -123,12 +123,13 @@ Public Class ReportTests
         For Each form In forms
             Dim find = Function(name As String) form.Controls.Find(name, True)(0)
             Dim viewer = CType(find("CrystalReportViewer1"), CrystalDecisions.Windows.Forms.CrystalReportViewer)
+            Dim viewReport = CType(find("BtnViewReport"), Button)
             find("TbxDepCode").Text = "S01"
             find("TbxStockDate").Text = "15/12/2026"
-            Assert.Empty(Messages(Sub() CType(find("BtnViewReport"), Button).PerformClick()))
+            Assert.Empty(Messages(Sub() viewReport.PerformClick()))
             find("TbxDepCode").Text = ""
             find("TbxStockDate").Text = "05/03/2009"
-            Assert.Empty(Messages(Sub() CType(find("BtnViewReport"), Button).PerformClick()))
+            Assert.Empty(Messages(Sub() viewReport.PerformClick()))
             Assert.Equal({"Report: " & form.Name & "_Report (" & form.Name & "_Report.rpt)", "@DEP_CODE = 0", "@STOCK_DATE = 2009-03-05"},
                          viewer.ReportText.Lines)
             form.Close()
