@@ -77,6 +77,43 @@ Namespace DevExpress.XtraEditors
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
+        Private _programText As String = ""
+
+        ' Text that the program sets is taken as it is; only typed text has to fit the mask.
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                _programText = value
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ' Empty, set by the program, or fitting the mask: RegEx, the whole text matches EditMask;
+        ' Numeric, the text is a number.
+        Private Function TextFitsMask() As Boolean
+            If Text = "" OrElse Text = _programText OrElse Properties.Mask.EditMask = "" Then Return True
+            Select Case Properties.Mask.MaskType
+                Case Mask.MaskType.RegEx
+                    Return System.Text.RegularExpressions.Regex.IsMatch(Text, "\A(?:" & Properties.Mask.EditMask & ")\z")
+                Case Mask.MaskType.Numeric
+                    Return IsNumeric(Text)
+            End Select
+            Return True
+        End Function
+
+        ' Text that does not fit keeps the focus: Leave (raised before Validating) is held back and
+        ' Validating is cancelled, so neither the Leave handlers nor a clicked button act on it.
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If TextFitsMask() Then MyBase.OnLeave(e)
+        End Sub
+
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+            If Not TextFitsMask() Then e.Cancel = True
+            MyBase.OnValidating(e)
+        End Sub
+
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Not e.Handled Then

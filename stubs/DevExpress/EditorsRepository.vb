@@ -18,7 +18,7 @@ Namespace DevExpress.XtraEditors.Mask
         Custom
     End Enum
 
-    ' Held only; masks are not enforced.
+    ' Held here; TextEdit keeps the focus while typed text does not fit a RegEx or Numeric mask.
     Public Class MaskProperties
         Public Property EditMask As String = ""
         Public Property MaskType As MaskType = MaskType.None

@@ -81,6 +81,19 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub ATypedLifeThatIsNotANumberIsHeldBackUntilItIsOne()
+        menu.TbxBuyDate.Text = "01/12/2024"
+        menu.TbxLife.SelectedText = "abc"
+        LeaveControl(menu.TbxLife)
+        Assert.Equal("", menu.tbxRATE.Text)
+        menu.TbxLife.SelectAll()
+        menu.TbxLife.SelectedText = "5"
+        LeaveControl(menu.TbxLife)
+        Assert.Equal("20.00", menu.tbxRATE.Text)
+        Assert.Equal("30/11/2029", menu.TbxExpireDate.Text)
+    End Sub
+
+    <Fact>
     Public Sub AnAssetWithoutAPriceIsNotSaved()
         menu.TbxAssetCode.Text = "2412-A01-TST001-0001"
         menu.TbxLife.Text = "5"
