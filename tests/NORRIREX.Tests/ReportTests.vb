@@ -23,38 +23,24 @@ Public Class ReportTests
 
     ''' <summary>Runs the action, which opens a save dialog, and clicks the dialog's Save button.</summary>
     Private Shared Sub ClickingSave(ByVal action As Action)
-        Dim watch As New Timer With {.Interval = 50}
-        AddHandler watch.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
-                                   If dialog Is Nothing Then Return
-                                   watch.Stop()
-                                   Descendants(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
-                               End Sub
-        watch.Start()
-        Try
-            action()
-        Finally
-            watch.Stop()
-        End Try
+        Watching(Sub(watch)
+                     Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "DialogForm")
+                     If dialog Is Nothing Then Return
+                     watch.Stop()
+                     Descendants(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                 End Sub, action)
     End Sub
 
     ''' <summary>Runs the action, which opens a modal XtraReport preview; returns its label text and rows, and closes it.</summary>
     Private Shared Function Preview(ByVal action As Action) As Tuple(Of String, DataTable)
         Dim result As Tuple(Of String, DataTable) = Nothing
-        Dim watch As New Timer With {.Interval = 50}
-        AddHandler watch.Tick, Sub()
-                                   Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Controls.ContainsKey("ReportRows") AndAlso f.Modal)
-                                   If window Is Nothing Then Return
-                                   Dim rows = CType(window.Controls("ReportRows"), DataGridView).DataSource
-                                   result = Tuple.Create(window.Controls("ReportText").Text, CType(rows, DataTable))
-                                   window.Close()
-                               End Sub
-        watch.Start()
-        Try
-            action()
-        Finally
-            watch.Stop()
-        End Try
+        Watching(Sub(watch)
+                     Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Controls.ContainsKey("ReportRows") AndAlso f.Modal)
+                     If window Is Nothing Then Return
+                     Dim rows = CType(window.Controls("ReportRows"), DataGridView).DataSource
+                     result = Tuple.Create(window.Controls("ReportText").Text, CType(rows, DataTable))
+                     window.Close()
+                 End Sub, action)
         Return result
     End Function
 

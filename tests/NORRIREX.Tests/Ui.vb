@@ -7,23 +7,28 @@ Module Ui
     ''' <summary>Runs the action; every message box it shows is answered with the given button. Returns their texts.</summary>
     Function Answering(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)
+        Watching(Sub(watch)
+                     For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                         If box.GetType().Name = "MessageBoxForm" AndAlso box.DialogResult = DialogResult.None Then
+                             seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                             box.DialogResult = answer
+                         End If
+                     Next
+                 End Sub, action)
+        Return seen
+    End Function
+
+    ''' <summary>Runs the action while a timer calls tick every 30 ms, so that a test can deal with the modal windows the action opens.</summary>
+    Sub Watching(ByVal tick As Action(Of Timer), ByVal action As Action)
         Dim watch As New Timer With {.Interval = 30}
-        AddHandler watch.Tick, Sub()
-                                   For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If box.GetType().Name = "MessageBoxForm" AndAlso box.DialogResult = DialogResult.None Then
-                                           seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                                           box.DialogResult = answer
-                                       End If
-                                   Next
-                               End Sub
+        AddHandler watch.Tick, Sub() tick(watch)
         watch.Start()
         Try
             action()
         Finally
             watch.Stop()
         End Try
-        Return seen
-    End Function
+    End Sub
 
     ''' <summary>Logs in through the login form as the program starts it; returns the main menu it opens, loaded for this user.</summary>
     Function LogIn(ByVal user As String, ByVal password As String) As NORRIREX.mainMenu
