@@ -248,8 +248,11 @@ Public Class AS01
             'Do nothing
         Else
             sqlconn.Open()
-            displayGrid(sqlconn)
-            sqlconn.Close()
+            Try
+                displayGrid(sqlconn)
+            Finally
+                sqlconn.Close()
+            End Try
         End If
     End Sub
 
@@ -258,8 +261,11 @@ Public Class AS01
             'Do nothing
         Else
             sqlconn.Open()
-            displayGrid(sqlconn)
-            sqlconn.Close()
+            Try
+                displayGrid(sqlconn)
+            Finally
+                sqlconn.Close()
+            End Try
         End If
     End Sub
 
@@ -399,7 +405,7 @@ Public Class AS01
         End Try
 
         ' Drops the trailing "|" added after the last ID.
-        strDepart = strDepart.Remove(strDepart.Length - 1, 1)
+        If strDepart.Length > 0 Then strDepart = strDepart.Remove(strDepart.Length - 1, 1)
 
         TbxTransTo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         TbxTransTo.Properties.Mask.EditMask = strDepart
@@ -452,8 +458,8 @@ Public Class AS01
                 cmd.ExecuteNonQuery()
 
             Next increCnt
-            complete = True
             trans.Commit()
+            complete = True
 
         Catch ex As Exception
 
