@@ -33,7 +33,7 @@ Public Class AS02
         If e.Button Is BtxUploadImageAsset.Properties.Buttons(0) Then
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 BtxUploadImageAsset.Text = OpenFileDialog1.FileName
-                ImgAsset.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ImgAsset.Image = ImageFromStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName))
             End If
         ElseIf e.Button Is BtxUploadImageAsset.Properties.Buttons(1) Then
             BtxUploadImageAsset.Text = ""
@@ -155,7 +155,7 @@ Public Class AS02
 
         ' Insert or update is decided by whether the code already exists under the selected type.
         ' The type is the combo index plus one, so the third item stores "3".
-        If IsExist(TbxAssetGroup.Text, (cmbType.SelectedIndex + 1).ToString) = True Then
+        If IsExist(TbxAssetGroup.Text.Trim, (cmbType.SelectedIndex + 1).ToString) = True Then
             Act = "U"
             Message = "แก้ไขข้อมูลเรียบร้อย"
         Else
