@@ -73,8 +73,11 @@ Public Class AS03
         End If
 
         sqlconn.Open()
-        displayGrid(sqlconn)
-        sqlconn.Close()
+        Try
+            displayGrid(sqlconn)
+        Finally
+            sqlconn.Close()
+        End Try
     End Sub
 
     Private Sub LueDepartCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LueDepartCode.Leave
@@ -83,14 +86,20 @@ Public Class AS03
         End If
 
         sqlconn.Open()
-        displayGrid(sqlconn)
-        sqlconn.Close()
+        Try
+            displayGrid(sqlconn)
+        Finally
+            sqlconn.Close()
+        End Try
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         sqlconn.Open()
-        displayGrid(sqlconn)
-        sqlconn.Close()
+        Try
+            displayGrid(sqlconn)
+        Finally
+            sqlconn.Close()
+        End Try
     End Sub
 
     Private Sub btnCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheck.Click
