@@ -259,7 +259,7 @@ Public Class AS06
     ''' <summary>
     ''' Accepts the typed period only if it is the same as or later than the latest recorded
     ''' DP_YEAR/DP_MONTH. The same month passes, and so does any date when no period is recorded
-    ''' yet. It starts as True, so a failing query still returns True after the error message.
+    ''' yet. It starts as True, but a failing query returns False after the error message.
     ''' </summary>
     Private Function checkDepreDate() As Boolean
         checkDepreDate = True
@@ -297,6 +297,7 @@ Public Class AS06
             dtr.Close()
         Catch ex As Exception
             msgErr(ex.Message)
+            checkDepreDate = False
         Finally
             sqlconn.Close()
         End Try
