@@ -150,16 +150,19 @@ Partial Public Class AS08
         TbxTotalDepre.EditValue = total
     End Sub
 
+    Private saveSucceeded As Boolean
+
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         CAL_Total_Depre()
         SaveData()
-        ' LoadDetail runs even when SaveData fails, so grid edits are replaced by the database
-        ' values.
-        LoadDetail()
+        ' LoadDetail runs only when SaveData succeeds, so grid edits are kept when the save
+        ' fails.
+        If saveSucceeded Then LoadDetail()
 
     End Sub
 
     Private Sub SaveData()
+        saveSucceeded = False
         Try
             sqlconn.Open()
             Dim sqlCmd As SqlCommand
@@ -220,6 +223,7 @@ Partial Public Class AS08
                 sqlCmd.ExecuteNonQuery()
             Next
             sqlTran.Commit()
+            saveSucceeded = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
