@@ -146,8 +146,8 @@ Public Class ASR11
 
         ' Rows are copied in the grid's current order, so any sorting or filtering done in the
         ' grid also appears in the printout.
-        For x = 0 To GridView1.RowCount - 1
-            ' GetDataSourceRowIndex converts the grid's visible position into the row's index in
+        For x = 0 To GridView1.DataRowCount - 1
+            ' GetDataSourceRowIndex converts the grid's data row handle into the row's index in
             ' DataTable1.
             rpt.DataSet1.Tables(0).ImportRow(DataTable1.Rows(GridView1.GetDataSourceRowIndex(x)))
         Next

@@ -107,6 +107,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ' No view groups its rows here, so every shown row is a data row.
+        Public ReadOnly Property DataRowCount As Integer
+            Get
+                Return RowCount
+            End Get
+        End Property
+
         Public Property FocusedRowHandle As Integer
             Get
                 Return _focused
