@@ -38,6 +38,7 @@ Public Class AST01
             End If
             ' Clearing first keeps rows from a previously loaded file out of the grid.
             DataTable1.Clear()
+            Me.btnSave.Enabled = False
             DataTable1.ReadXml(TbeBrowse.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -60,6 +61,7 @@ Public Class AST01
             Next
         Next
         If foundDupAsset = True Then
+            Me.btnSave.Enabled = False
             MsgBox("ใน Table นี้มีหมายเลข Mat No. ซ้ำ กรุณาลบหมายเลขที่ซ้ำ แล้วตรวจสอบใหม่อีกครั้ง")
         Else
             Try
