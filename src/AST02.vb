@@ -17,7 +17,7 @@ Public Class AST02
             myTableLogonInfo.ConnectionInfo = myConnectionInfo
             myTable.ApplyLogOnInfo(myTableLogonInfo)
             'Call set proc's owner if report use store procedures
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 ' Stored-procedure tables get their location qualified with the database and dbo
                 ' owner, so a location P becomes <DatabaseName>.dbo.P.
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
@@ -70,6 +70,10 @@ Public Class AST02
     Private Sub AST02_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The menu entry for this form is enabled again once it closes.
         mainMenu.mnuAST02.Enabled = True
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Close()
+            ActiveReport.Dispose()
+        End If
     End Sub
 
     Private Sub AST02_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

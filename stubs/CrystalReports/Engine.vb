@@ -19,6 +19,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ' There is no report file whose links could be checked.
         Public Sub VerifyDatabase()
         End Sub
+
+        ' Closing the report lets go of its data source.
+        Public Sub Close()
+            _DataSource = Nothing
+        End Sub
     End Class
 
     Public Class ReportClass
