@@ -16,7 +16,7 @@ Public Class AST04
             myTable.ApplyLogOnInfo(myTableLogonInfo)
             ' Tables whose name contains "proc", in any case, get their location qualified with
             ' the configured database and dbo schema, so "X" becomes "<DatabaseName>.dbo.X".
-            If (myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1) Then
+            If (myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1) AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
             myTable.LogOnInfo.ConnectionInfo.ServerName = myConnectionInfo.ServerName
@@ -80,6 +80,11 @@ Public Class AST04
     Private Sub AST04_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This re-enables the main menu entry for this screen once the form closes.
         mainMenu.mnuAST04.Enabled = True
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Close()
+            ActiveReport.Dispose()
+            ActiveReport = Nothing
+        End If
     End Sub
 
     Private Sub AST04_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
