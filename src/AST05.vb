@@ -23,7 +23,7 @@ Public Class AST05
 
             ' ### To support tables within Stored Procedures, we need to modify the
             ' ### Location field to include the database name. This is a work-around.
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then    ' #### SP: 必须加上DB Name
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then    ' #### SP: 必须加上DB Name
                 ' Tables whose name contains "proc" in any case get the database name prefixed, so
                 ' a location "sp_list" in database "ASSET" becomes "ASSET.dbo.sp_list".
                 myTable.Location = myConnectionInfo.DatabaseName + ".dbo." + myTable.Location
@@ -88,6 +88,10 @@ Public Class AST05
 
     Private Sub AST05_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         mainMenu.mnuAST05.Enabled = True
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Close()
+            ActiveReport.Dispose()
+        End If
     End Sub
 
     Private Sub AST05_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
