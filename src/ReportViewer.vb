@@ -79,10 +79,9 @@ Public Class ReportViewer
         Dim ParameterFields1 As New ParameterFields
         Dim ParameterField1() As ParameterField
         Dim DefaultProcessParam As Integer = 0
-        ' The arrays hold 21 entries, so the grid may have at most 21 parameter rows before
-        ' indexing fails.
-        ParameterField1 = New ParameterField(20) {}
-        ParameterValue = New ParameterDiscreteValue(20) {}
+        ' The arrays hold one entry per parameter row.
+        ParameterField1 = New ParameterField(TableParameterList.Rows.Count - 1) {}
+        ParameterValue = New ParameterDiscreteValue(TableParameterList.Rows.Count - 1) {}
         Dim i As Integer
         Dim ValueData As String
 
@@ -191,7 +190,8 @@ Public Class ReportViewer
             ' Tables whose name contains "proc" in any case get their location qualified with the
             ' database and dbo schema, e.g. database "DB" and location "spList" give
             ' "DB.dbo.spList".
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 _
+                    AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
             myTable.LogOnInfo.ConnectionInfo.ServerName = myConnectionInfo.ServerName
