@@ -58,9 +58,13 @@ Module assetModule
     Function getLocalIP() As String
         Dim localIP As String = ""
         If OSVersion().Contains("NT 6") Then
-            ' On NT 6 systems the host needs at least three addresses, or this index is out of
-            ' range.
-            localIP = System.Net.Dns.GetHostEntry(System.Environment.MachineName).AddressList(2).ToString
+            ' On NT 6 systems the first IPv4 address of the host is used.
+            For Each address As System.Net.IPAddress In System.Net.Dns.GetHostEntry(System.Environment.MachineName).AddressList
+                If address.AddressFamily = Net.Sockets.AddressFamily.InterNetwork Then
+                    localIP = address.ToString
+                    Exit For
+                End If
+            Next
         Else
 
             localIP = System.Net.Dns.GetHostEntry(System.Environment.MachineName).AddressList(0).ToString
