@@ -7,8 +7,8 @@ Public Class imageView
     Dim imgHeight As Integer
 
     ''' <summary>
-    ''' This only stores the values, and Load applies them. The w and h values size PictureEdit1 and
-    ''' center the form, while the image's own size sets the form size.
+    ''' This only stores the values, and Load applies them. The w and h values size PictureEdit1,
+    ''' while the image's own size sets the form size, and the form is centered by that size.
     ''' </summary>
     Public Sub New(ByVal headerText As String, ByVal inImg As Image, ByVal w As Integer, ByVal h As Integer)
 
@@ -46,13 +46,13 @@ Public Class imageView
             Me.panel.AutoScroll = True
         Else
             Me.Height = myImage.Height + 20
-            Me.AutoScroll = False
-            Me.panel.AutoScroll = False
+            Me.AutoScroll = myImage.Width > My.Computer.Screen.WorkingArea.Width
+            Me.panel.AutoScroll = Me.AutoScroll
         End If
 
-        ' For example, a working area 1920 wide with w = 500 gives x = 710.
-        Dim xPOS As Integer = CInt(My.Computer.Screen.WorkingArea.Width / 2 - imgWidth / 2)
-        Dim yPOS As Integer = CInt(My.Computer.Screen.WorkingArea.Height / 2 - imgHeight / 2)
+        ' For example, a working area 1920 wide with a form 500 wide gives x = 710.
+        Dim xPOS As Integer = CInt(My.Computer.Screen.WorkingArea.Width / 2 - Me.Width / 2)
+        Dim yPOS As Integer = CInt(My.Computer.Screen.WorkingArea.Height / 2 - Me.Height / 2)
         Me.Location = New Point(xPOS, yPOS)
     End Sub
 End Class
