@@ -144,8 +144,8 @@ Public Class loginForm
             CFDataSource = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATASOURCE", "dbserver.example")
             CFDatabase = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATABASE_ACCOUNT", "CS_ACCOUNT_EVDANO")
             CFFactoryDatabase = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATABASE_FACTORY", "AlviRex_EVDANO")
-            CFUser = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLUSER", "sa")
-            CFPassword = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLPASSWD", "<SQL_PASSWORD>")
+            CFUser = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLUSER", "")
+            CFPassword = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLPASSWD", "")
             rev = True
         Else
             msgErr("กรุณาเลือก Server ก่อน")
