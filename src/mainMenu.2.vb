@@ -112,7 +112,7 @@ Partial Public Class mainMenu
         If LueAssetGroup.EditValue Is Nothing Then Exit Sub
         displayGrid()
         ClearControl()
-        If CbxOption4.Checked = True And TbxAssetCode.Text <> "" Then
+        If CbxTransfered.Checked = False And CbxOption4.Checked = True And TbxAssetCode.Text <> "" Then
             Dim tmpStr As String = ""
             tmpStr = LastAssetCode()
 
@@ -126,7 +126,7 @@ Partial Public Class mainMenu
                 TbxAssetCode.Text = TbxAssetCode.Text.Remove(16, 4)
                 TbxAssetCode.Text = TbxAssetCode.Text & Val(tmpStr).ToString("0000")
             End If
-            TbxAssetCode.Select(17, 4)
+            TbxAssetCode.Select(16, 4)
         End If
     End Sub
 
