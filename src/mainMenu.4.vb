@@ -55,6 +55,7 @@ Partial Public Class mainMenu
                 Dim sqlT As SqlTransaction = sqlconn.BeginTransaction
                 If DataTable1.Rows.Count > 0 Then
                     For Each dr As DataRow In DataTable1.Rows
+                        If dr.RowState = DataRowState.Deleted Then Continue For
                         Dim sqlcmT As SqlCommand = sqlconn.CreateCommand
                         sqlcmT.CommandType = CommandType.StoredProcedure
                         sqlcmT.Transaction = sqlT
@@ -166,7 +167,7 @@ Partial Public Class mainMenu
             End Try
 
             If _IsTransferedAsset Then ''ใช่ ทรัพย์สินนี้คือทรัพย์สินที่แผนกนี้จะทำการรับโอน
-                If LueDepartCode.EditValue Is Nothing And LueAssetGroup.EditValue Is Nothing Then
+                If LueDepartCode.EditValue Is Nothing Or LueAssetGroup.EditValue Is Nothing Then
                     msgErr("กรุณาเลือกกลุ่มทรัพย์สินและแผนกใหม่ของทรัพย์สินที่ต้องการกรอกรับโอนเสียก่อน")
                     tbxTransFrom.Text = ""
 
@@ -304,7 +305,6 @@ Partial Public Class mainMenu
             If msgQA(_msgNotice) = Windows.Forms.DialogResult.Yes Then
 
                 Dim GridViewTextNewCode As String = TbxAssetCode.Text.Substring(0, 5) & LueDepartCode.EditValue & TbxAssetCode.Text.Substring(8, 12)
-                Dim _returnCodeStr As String = TbxAssetCode.Text.Trim
                 sqlconn.Open()
                 Dim sqlt As SqlTransaction = sqlconn.BeginTransaction
                 Try
@@ -316,7 +316,7 @@ Partial Public Class mainMenu
                     sqlcm.Parameters.AddWithValue("@TRANSFER_TO", DBNull.Value)
                     sqlcm.Parameters.AddWithValue("@TRANSFER_FROM", tbxTransFrom.Text.Trim)
                     sqlcm.Parameters.AddWithValue("@TRANS_DATE", IIf(TbxTransDate.Text = "", DBNull.Value, convertTH2DB(TbxTransDate.Text)))
-                    sqlcm.Parameters.AddWithValue("@USER_ID", tbxTransFrom.Text.Trim)
+                    sqlcm.Parameters.AddWithValue("@USER_ID", LoginUser)
 
                     sqlcm.Parameters.Add("@O_ASSET_CODE", SqlDbType.VarChar, 50)
                     sqlcm.Parameters("@O_ASSET_CODE").Direction = ParameterDirection.Output
@@ -325,8 +325,8 @@ Partial Public Class mainMenu
                     ' different running number from the one proposed. The confirmation text tells
                     ' the user this can happen.
                     Orig = CStr(sqlcm.Parameters("@O_ASSET_CODE").Value)
-                    _IsSaved = True
                     sqlt.Commit()
+                    _IsSaved = True
                 Catch ex As Exception
                     sqlt.Rollback()
                     msgErr(ex.Message)
@@ -341,7 +341,7 @@ Partial Public Class mainMenu
 
                 End If
 
-                Dim i As Integer = FindGridRow(gridControl1, GridView1, "ASSET_CODE", _returnCodeStr)
+                Dim i As Integer = FindGridRow(gridControl1, GridView1, "ASSET_CODE", Orig)
                 If i <> -999999 Then
                     If i > -1 Then
                         GridView1.FocusedRowHandle = i
