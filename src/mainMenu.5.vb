@@ -63,9 +63,9 @@ Partial Public Class mainMenu
             tbxTransFrom.Visible = False
             tbxTransTo.Visible = False
 
-            ' Unchecking enables TbxACCode for every role, whatever setProgramPermission set
-            ' before.
-            TbxACCode.Enabled = True
+            ' Unchecking enables TbxACCode only for the roles that setProgramPermission
+            ' allows to edit it.
+            TbxACCode.Enabled = (UserDEP = "manager" Or UserDEP = "account")
             chkDepreFlag.Enabled = True
         End If
     End Sub
@@ -386,7 +386,7 @@ Partial Public Class mainMenu
             tbxTransTo.Text = ""
             tbxRATE.Text = ""
             CbxIsReportDisplay.CheckState = CheckState.Unchecked
-            CbxDestroyed.CheckState = CheckState.Checked
+            CbxDestroyed.CheckState = CheckState.Unchecked
             chkDepreFlag.Checked = False
             ChkExtBr.Checked = False
             tbxDestroyNo.Text = ""
