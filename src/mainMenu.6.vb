@@ -162,7 +162,11 @@ Partial Public Class mainMenu
             End If
 
             'Select TbxAssetCode.Text 0001 only
-            TbxAssetCode.Select(16, 4)
+            If CbxTransfered.Checked = True Then
+                TbxAssetCode.Select(18, 3)
+            Else
+                TbxAssetCode.Select(16, 4)
+            End If
 
         End If
 
@@ -418,7 +422,9 @@ Partial Public Class mainMenu
         If e.Button Is BtxUploadImageAsset.Properties.Buttons(0) Then
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 BtxUploadImageAsset.Text = OpenFileDialog1.FileName
-                ImgAsset.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldImage As Image = ImgAsset.Image
+                ImgAsset.Image = ImageFromStream(File.ReadAllBytes(OpenFileDialog1.FileName))
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         ElseIf e.Button Is BtxUploadImageAsset.Properties.Buttons(1) Then
             BtxUploadImageAsset.Text = ""
