@@ -336,7 +336,6 @@ Partial Public Class mainMenu
     Private Sub mnuASR11_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuASR11.ItemClick
 
         Dim AssetAs08 As New ASR11
-        BtnEditDP.Enabled = False
         mnuASR11.Enabled = False
 
         AssetAs08.Show()
