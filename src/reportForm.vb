@@ -21,16 +21,19 @@ Public Class reportForm
         ' column holds the values the user types. Quotes are doubled so the id stays inside the
         ' string literal.
         sqlStr = "SELECT [Report_id] REPORT_ID, [Param_id] PARAM_ID, [Param_Name] PARAM_NAME, " & _
-                             " [Param_desc] PARAM_DESC, [Param_no] PARAM_NAME, [Require_Valid] REQUIRE_VALID, " & _
+                             " [Param_desc] PARAM_DESC, [Param_no] PARAM_NO, [Require_Valid] REQUIRE_VALID, " & _
                              " [Cal_Pattern] CAL_PATTERN, [Default] [DEFAULT]," & _
                              " [Range_Valid_From] RANGE_VALID_FROM, [Range_Valid_To] RANGE_VALID_TO " & _
                              " FROM CS_REPORT_PARAM2 WHERE REPORT_ID = '" & Replace(selectedReport, "'", "''") & "' "
         ' One open connection serves both the parameter read and the header read; setReportHeader
         ' needs it open.
         sqlconn.Open()
-        fillDataTable(sqlconn, sqlStr, Me.DataTable1)
-        setReportHeader(sqlconn)
-        sqlconn.Close()
+        Try
+            fillDataTable(sqlconn, sqlStr, Me.DataTable1)
+            setReportHeader(sqlconn)
+        Finally
+            sqlconn.Close()
+        End Try
 
     End Sub
 
@@ -47,7 +50,8 @@ Public Class reportForm
             ' Tables whose name contains "proc" in any case get their location qualified with the
             ' database and dbo schema, e.g. database "AM" and location "procAssets" give
             ' "AM.dbo.procAssets".
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso _
+                Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
             'set server name for crystal report
@@ -71,10 +75,10 @@ Public Class reportForm
         Dim x As Integer
         ' Prepare parameter fields.  
         Dim myParams As New ParameterFields
-        ' Each array holds indexes 0 to 20, so at most 21 parameter rows fit; the loop indexes
+        ' Each array holds one entry per parameter row; the loop indexes
         ' them by row number.
-        Dim myParam(20) As ParameterField
-        Dim myDiscreteValue(20) As ParameterDiscreteValue
+        Dim myParam(DataTable1.Rows.Count - 1) As ParameterField
+        Dim myDiscreteValue(DataTable1.Rows.Count - 1) As ParameterDiscreteValue
         Dim iPositionCurRow As Integer = 0
 
         For x = 0 To DataTable1.Rows.Count - 1
@@ -124,13 +128,12 @@ Public Class reportForm
                         End If
                     End If
                 ElseIf CalPattern = "Number" Then
-                    myRegEx = New Regex("[0-9]+")
+                    myRegEx = New Regex("^[0-9]+$")
                     ' ถ้ามีการระบุค่า ParamValue จึงจะทำการเช็ค
                     If ParamValue <> "" Then
-                        rs1 = myRegEx.IsMatch(ParamValue)
+                        Dim myInt As Integer
+                        rs1 = myRegEx.IsMatch(ParamValue.Trim) AndAlso Integer.TryParse(ParamValue, myInt)
                         If rs1 Then
-                            Dim myInt As Integer
-                            myInt = CInt(ParamValue)
                             ' The value sent is the CInt form, e.g. "007" becomes "7".
                             TempValue = myInt.ToString.Trim
                         Else
