@@ -16,7 +16,7 @@ Public Class AST03
 
             ' ใน report ถ้าเป็น command หรือ store 
             ' ต้องไปแก้ location ดังนี้
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 ' This runs only for tables whose name contains "proc" in any letter case, and
                 ' puts the database name and dbo in front of the location.
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
@@ -70,6 +70,10 @@ Public Class AST03
 
     Private Sub AST03_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         mainMenu.mnuAST03.Enabled = True
+        If ActiveReport IsNot Nothing Then
+            ActiveReport.Close()
+            ActiveReport.Dispose()
+        End If
     End Sub
 
     Private Sub AST03_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
