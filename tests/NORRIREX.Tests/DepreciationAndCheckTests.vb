@@ -175,6 +175,9 @@ Public Class DepreciationAndCheckTests
 
         Assert.Equal(0, screen.DataTable1.Rows.Count)
         Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM SOLDEVO_CHECK WHERE ASSET_CODE LIKE '%-ZBCHK1-%' AND USER_ID = 'account' AND INPUT_DATE = CURDATE()")))
+        ' Another file loaded is not saved before it is checked.
+        Assert.Empty(Messages(Sub() screen.BtnLoadXML.PerformClick()))
+        Assert.False(screen.btnSave.Enabled)
         screen.Close()
         menu.Hide()
     End Sub

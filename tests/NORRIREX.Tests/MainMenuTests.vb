@@ -118,15 +118,22 @@ Public Class MainMenuTests
         menu.LueDepartCode.EditValue = "S01"
         LeaveControl(menu.LueDepartCode)
         Assert.Equal(1, menu.GridView1.RowCount)
+        ' A new code needs both the department and the group.
+        menu.LueAssetGroup.EditValue = Nothing
+        menu.tbxTransFrom.Text = "2412-A01-TST001-0001"
+        Assert.Equal({"กรุณาเลือกกลุ่มทรัพย์สินและแผนกใหม่ของทรัพย์สินที่ต้องการกรอกรับโอนเสียก่อน"}, Messages(Sub() LeaveControl(menu.tbxTransFrom)))
+        Assert.Equal("", menu.tbxTransFrom.Text)
+        menu.LueAssetGroup.EditValue = "TST001"
         menu.tbxTransFrom.Text = "2412-A01-TST001-0001"
         Assert.Equal({"ต้องการให้ระบบสร้างรหัสใหม่ให้หรือไม่?" & vbCrLf & "(หากเลือก No ผู้ใช้ต้องทำการสร้างรหัสทรัพย์สินใหม่เอง)"},
                      Answering(DialogResult.Yes, Sub() LeaveControl(menu.tbxTransFrom)))
         Assert.Equal("2412-S01-TST001-0001", menu.TbxAssetCode.Text)
         Dim shown = Answering(DialogResult.Yes, Sub() menu.BtnEdit.PerformClick())
         Assert.Equal("ทรัพย์สินถูกโอนไปยังรหัส 2412-S01-TST001-0001 เรียบร้อย", shown.Last())
-        Dim received = Query("SELECT TRANSFER_FROM, TRANS_FLAG FROM SOLDEVO_ITEM WHERE ASSET_CODE = '2412-S01-TST001-0001'").Rows(0)
+        Dim received = Query("SELECT TRANSFER_FROM, TRANS_FLAG, USER_ID FROM SOLDEVO_ITEM WHERE ASSET_CODE = '2412-S01-TST001-0001'").Rows(0)
         Assert.Equal("2412-A01-TST001-0001", received("TRANSFER_FROM"))
         Assert.Equal(DBNull.Value, received("TRANS_FLAG"))
+        Assert.Equal("account", received("USER_ID"))
     End Sub
 
     <Fact>

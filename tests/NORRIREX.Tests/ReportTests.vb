@@ -89,6 +89,10 @@ Public Class ReportTests
         first.Close()
         Dim form = OpenFromMenu(Of reportForm)(reports, reports.mnuAsset)
         Assert.Equal("รายงานทะเบียนทรัพย์สิน", form.lblReportHeader.Text)
+        Dim assetType = form.DataTable1.Rows.IndexOf(form.DataTable1.Select("PARAM_ID = 'AssetType'")(0))
+        form.GridView1.SetRowCellValue(assetType, form.colDEFAULT, "1a")
+        Assert.Equal({"กรุณากรอกค่า ประเภททรัพย์สิน ในรูปแบบตัวเลขเท่านั้น"}, Messages(Sub() form.SimpleButton1.PerformClick()))
+        form.GridView1.SetRowCellValue(assetType, form.colDEFAULT, "")
         form.GridView1.SetRowCellValue(form.DataTable1.Rows.IndexOf(form.DataTable1.Select("PARAM_ID = 'BDate'")(0)), form.colDEFAULT, "05/03/2009")
         Assert.Empty(Messages(Sub() form.SimpleButton1.PerformClick()))
         Dim lines = form.CrystalReportViewer1.ReportText.Lines
