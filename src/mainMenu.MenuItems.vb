@@ -70,10 +70,9 @@ Partial Public Class mainMenu
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, ties this method to btnCheckacc_asset. Only the
-    ''' button is disabled, so mnuAS09 can still open another CheckACC_ASSET.
+    ''' Only the button is disabled, so mnuAS09 can still open another CheckACC_ASSET.
     ''' </summary>
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckacc_asset.Click
+    Private Sub btnCheckacc_asset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckacc_asset.Click
         Dim ACC_ASSET As New CheckACC_ASSET
         btnCheckacc_asset.Enabled = False
         ACC_ASSET.Show()
@@ -335,10 +334,10 @@ Partial Public Class mainMenu
 
     Private Sub mnuASR11_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuASR11.ItemClick
 
-        Dim AssetAs08 As New ASR11
+        Dim AssetAsr11 As New ASR11
         mnuASR11.Enabled = False
 
-        AssetAs08.Show()
+        AssetAsr11.Show()
     End Sub
 
 
