@@ -213,11 +213,11 @@ Partial Public Class mainMenu
                     ' department, the group and running number 0001.
                     Dim _NewID As String = (tbxTransFrom.Text.Substring(0, 5) & LueDepartCode.EditValue & "-" & LueAssetGroup.EditValue & "-0001") ''แผนกเก่า + แผนกใหม่ + หมวด + 0001
 
-                    Dim _IsReturenCurrentNewid = False
-                    While _IsReturenCurrentNewid = False
+                    Dim _IsNewIdFree = False
+                    While _IsNewIdFree = False
                         If Not IsExist((XtraTabControl1.SelectedTabPageIndex + 1).ToString, _NewID) Then
 
-                            _IsReturenCurrentNewid = True
+                            _IsNewIdFree = True
                         Else
                             ' Keep the old code's first five characters, the new department and
                             ' the group, and retry with the next running number until IsExist
@@ -298,9 +298,9 @@ Partial Public Class mainMenu
             Dim OldASSET_CODE As String = GridView1.GetFocusedRowCellValue("ASSET_CODE").ToString
             ' The proposed new code is TRANSFER_FROM with every occurrence of the old department
             ' (characters 5–7 of the focused code) replaced by the selected department.
-            Dim Orig As String = GridView1.GetFocusedRowCellValue("TRANSFER_FROM").ToString.Replace(OldASSET_CODE.Substring(5, 3), LueDepartCode.EditValue.ToString)
+            Dim NewAssetCode As String = GridView1.GetFocusedRowCellValue("TRANSFER_FROM").ToString.Replace(OldASSET_CODE.Substring(5, 3), LueDepartCode.EditValue.ToString)
 
-            Dim _msgNotice As String = "ระบบกำลังจะทำการรับทรัพย์สิน" & vbCrLf & vbCrLf & "จากเดิมรหัส " & OldASSET_CODE & " และมาจากแผนก " & OldASSET_CODE.Substring(5, 3) & vbCrLf & vbCrLf & "และเปลี่ยนรหัสไปเป็น " & Orig & " เพื่อโอนเข้ามายังแผนก " & LueDepartCode.EditValue & vbCrLf & vbCrLf & "ยืนยันการกรอกรับโอนหรือไม่? " & vbCrLf & vbCrLf & "(หากรหัสทรัพย์สินใหม่ซ้ำกับที่มีอยู่แล้วในแผนกใหม่ ระบบจะเปลี่ยนเลขรันนิ่งให้อัตโนมัติ)"
+            Dim _msgNotice As String = "ระบบกำลังจะทำการรับทรัพย์สิน" & vbCrLf & vbCrLf & "จากเดิมรหัส " & OldASSET_CODE & " และมาจากแผนก " & OldASSET_CODE.Substring(5, 3) & vbCrLf & vbCrLf & "และเปลี่ยนรหัสไปเป็น " & NewAssetCode & " เพื่อโอนเข้ามายังแผนก " & LueDepartCode.EditValue & vbCrLf & vbCrLf & "ยืนยันการกรอกรับโอนหรือไม่? " & vbCrLf & vbCrLf & "(หากรหัสทรัพย์สินใหม่ซ้ำกับที่มีอยู่แล้วในแผนกใหม่ ระบบจะเปลี่ยนเลขรันนิ่งให้อัตโนมัติ)"
 
             If msgQA(_msgNotice) = Windows.Forms.DialogResult.Yes Then
 
@@ -312,7 +312,7 @@ Partial Public Class mainMenu
                     sqlcm.Transaction = sqlt
                     sqlcm.CommandText = "[ASSET_TR_SAVE]"
                     sqlcm.CommandType = CommandType.StoredProcedure
-                    sqlcm.Parameters.AddWithValue("@ASSET_CODE", Orig.Trim)
+                    sqlcm.Parameters.AddWithValue("@ASSET_CODE", NewAssetCode.Trim)
                     sqlcm.Parameters.AddWithValue("@TRANSFER_TO", DBNull.Value)
                     sqlcm.Parameters.AddWithValue("@TRANSFER_FROM", tbxTransFrom.Text.Trim)
                     sqlcm.Parameters.AddWithValue("@TRANS_DATE", IIf(TbxTransDate.Text = "", DBNull.Value, convertTH2DB(TbxTransDate.Text)))
@@ -324,7 +324,7 @@ Partial Public Class mainMenu
                     ' The stored procedure returns the code it actually saved, which can have a
                     ' different running number from the one proposed. The confirmation text tells
                     ' the user this can happen.
-                    Orig = CStr(sqlcm.Parameters("@O_ASSET_CODE").Value)
+                    NewAssetCode = CStr(sqlcm.Parameters("@O_ASSET_CODE").Value)
                     sqlt.Commit()
                     _IsSaved = True
                 Catch ex As Exception
@@ -336,12 +336,12 @@ Partial Public Class mainMenu
                 End Try
 
                 If _IsSaved Then
-                    msgOK("ทรัพย์สินถูกโอนไปยังรหัส " & Orig & " เรียบร้อย")
+                    msgOK("ทรัพย์สินถูกโอนไปยังรหัส " & NewAssetCode & " เรียบร้อย")
                     displayGrid()
 
                 End If
 
-                Dim i As Integer = FindGridRow(gridControl1, GridView1, "ASSET_CODE", Orig)
+                Dim i As Integer = FindGridRow(gridControl1, GridView1, "ASSET_CODE", NewAssetCode)
                 If i <> -999999 Then
                     If i > -1 Then
                         GridView1.FocusedRowHandle = i
