@@ -18,7 +18,7 @@ Partial Public Class mainMenu
 
     'Save Subroutine
     Private Sub saveAsset()
-        Dim updateHead As Boolean = False
+        Dim isSaved As Boolean = False
         If LueAssetGroup.EditValue Is Nothing Then
             msgErr("ยังไม่ได้ระบุ หมวดทรัพย์สิน ที่ต้องการเพิ่ม")
             LueAssetGroup.Focus()
@@ -115,7 +115,7 @@ Partial Public Class mainMenu
                 cmd.ExecuteNonQuery()
                 ' Set only after ExecuteNonQuery returns. A failed save shows the error, with no
                 ' success message and no grid refresh.
-                updateHead = True
+                isSaved = True
 
             Catch ex As Exception
                 msgErr(ex.Message)
@@ -123,7 +123,7 @@ Partial Public Class mainMenu
                 sqlconn.Close()
             End Try
 
-            If updateHead = True Then
+            If isSaved = True Then
                 msgOK("บันทึกข้อมูลเรียบร้อย")
                 displayGrid()
             End If
@@ -347,7 +347,7 @@ Partial Public Class mainMenu
 
         ' Transferred items carry TRANS_FLAG '*' and others NULL, so the same code is looked up
         ' only within the matching kind. The appended clause is one of two fixed literals.
-        Dim t As String = IIf(CbxTransfered.Checked = True, "and TRANS_FLAG = '*'", "and TRANS_FLAG is null")
+        Dim transFlagFilter As String = IIf(CbxTransfered.Checked = True, "and TRANS_FLAG = '*'", "and TRANS_FLAG is null")
 
         Try
 
@@ -357,7 +357,7 @@ Partial Public Class mainMenu
 
             cmd.CommandText = " SELECT ASSET_TYPE, ASSET_CODE FROM SOLDEVO_ITEM " _
                             & " WHERE ASSET_TYPE = @ASSET_TYPE  " _
-                            & "  and ASSET_CODE = @ASSET_CODE " + t
+                            & "  and ASSET_CODE = @ASSET_CODE " + transFlagFilter
 
             cmd.Parameters.AddWithValue("@ASSET_TYPE", AssetType)
             cmd.Parameters.AddWithValue("@ASSET_CODE", RunningAssetCode)
