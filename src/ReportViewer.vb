@@ -85,7 +85,7 @@ Public Class ReportViewer
         Dim i As Integer
         Dim ValueData As String
 
-        Dim NtumpNo As String
+        Dim InvNo As String
         Dim MatFrom As String
         Dim MatTo As String
 
@@ -162,7 +162,7 @@ Public Class ReportViewer
                 ElseIf TempParamName = "matNoTo" Then
                     MatTo = TempParamvalue
                 ElseIf TempParamName = "invNo" Then
-                    NtumpNo = TempParamvalue
+                    InvNo = TempParamvalue
                 End If
             End If
 
