@@ -83,7 +83,6 @@ Partial Public Class mainMenu
     End Sub
     Private Sub LueDepartCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LueDepartCode.Leave
         Dim SumResult As String
-        Dim TbxObj As TextEdit
 
         ' With no department chosen, neither the refresh nor the renumbering runs.
         If LueDepartCode.EditValue Is Nothing Then Exit Sub
@@ -109,8 +108,7 @@ Partial Public Class mainMenu
                     ' after it.
                     TbxAssetCode.Text = TbxAssetCode.Text.Remove(16, 4)
 
-                    TbxObj = TbxAssetCode
-                    With TbxObj
+                    With TbxAssetCode
                         ' "0000" pads 42 to "0042". Once the count reaches 10000 the code becomes
                         ' one character longer.
                         .Text = .Text + Val(SumResult).ToString("0000")

@@ -208,12 +208,9 @@ Partial Public Class mainMenu
             sqlCmd = sqlconn.CreateCommand
             sqlAdtr = New SqlDataAdapter
 
-            Dim intType As Integer
-
             ' ASSET_TYPE is the tab position plus one, so the tab order must match the type
             ' numbers stored in the database.
-            intType = XtraTabControl1.SelectedTabPageIndex + 1
-            assetType = CStr(intType)
+            assetType = CStr(XtraTabControl1.SelectedTabPageIndex + 1)
             assetGroup = CType(LueAssetGroup.EditValue, String)
             deptCode = CType(LueDepartCode.EditValue, String)
 
