@@ -9,8 +9,7 @@ Public Class AS02
         If DataStream Is DBNull.Value Then Return Nothing
         ' The stream is left open because GDI+ reads from it for as long as the image lives.
         Dim ms As New IO.MemoryStream(DataStream, 0, DataStream.Length)
-        Dim img As Object = Image.FromStream(ms)
-        Return img
+        Return Image.FromStream(ms)
     End Function
 
     Private Function ImageToStream(ByVal InputImage As Image) As Byte()
@@ -210,7 +209,7 @@ Public Class AS02
                               ByVal ColumnName As String, _
                               ByVal SearchText As String) As Integer
         Dim Grid As DevExpress.XtraGrid.Views.Base.ColumnView = GridCtr.MainView
-        Dim FindCol, IntRow As Integer
+        Dim rowHandle, IntRow As Integer
         IntRow = 0
         Try
             With Grid
@@ -218,9 +217,9 @@ Public Class AS02
                 ' LocateByValue searches from row 0. It returns the row handle, or a negative
                 ' handle when the value is not in the loaded rows. Focusing the row fires
                 ' FocusedRowChanged, which fills the editors.
-                FindCol = .LocateByValue(0, col, SearchText)
-                GridViewCtr.FocusedRowHandle = FindCol
-                IntRow = FindCol
+                rowHandle = .LocateByValue(0, col, SearchText)
+                GridViewCtr.FocusedRowHandle = rowHandle
+                IntRow = rowHandle
             End With
         Catch ex As Exception
             MsgBox(ex.Message)
