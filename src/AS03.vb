@@ -23,7 +23,7 @@ Public Class AS03
 
         Dim strAssetGroup As String
         Dim strDepartment As String
-        Dim strBegin As String
+        Dim buyDateFilter As String
 
         Dim mycommand As SqlClient.SqlCommand = sqlconnect.CreateCommand
         Dim dataadapter As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter()
@@ -35,29 +35,29 @@ Public Class AS03
         ' is the date part. The @BUY_DATE parameter is added only when the date box has text, so
         ' this test and the one below must stay in step or the query fails on an undeclared
         ' parameter.
-        strBegin = IIf(TbxBuyDate.Text.Trim = "", "", " AND CONVERT(VARCHAR(10), AI.BUY_DATE, 120) = @BUY_DATE ")
+        buyDateFilter = IIf(TbxBuyDate.Text.Trim = "", "", " AND CONVERT(VARCHAR(10), AI.BUY_DATE, 120) = @BUY_DATE ")
 
         If strAssetGroup = "" And strDepartment = "" Then
             ' Each asset row joins its group through characters 10 to 15 of ASSET_CODE, and the
             ' department filter reads characters 6 to 8. Rows whose code has no matching group
             ' never appear.
             mycommand.CommandText = " SELECT CONVERT(VARCHAR(20),BUY_DATE,103) BUY_DATE, CONVERT(VARCHAR(20),EXPIRE_DATE,103) EXPIRE_DATE, CONVERT(VARCHAR(20),BEGIN_DATE,103) BEGIN_DATE, CONVERT(VARCHAR(20),END_DATE,103) END_DATE, AI.ASSET_CODE, AI.ASSET_GROUP, AI.ASSET_TYPE, AI.AC_CODE,AG.ASSET_GROUP_DESC,AI.PURCHASE_CODE,AI.MODEL,AI.QTY,AI.PRICE,AI.REF,AI.LIFE,AI.REMARK, AI.CANCEL_FLAG, AI.REPORT_DP_FLAG, AI.LOCATION, AI.TRANS_FLAG, AI.TRANSFER_FROM, AI.TRANSFER_TO, AI.DESTROY_FLAG, AI.CHECK_FLAG " & _
-                                    " FROM SOLDEVO_ITEM AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP " & strBegin & " ORDER BY AI.ASSET_CODE ASC"
+                                    " FROM SOLDEVO_ITEM AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP " & buyDateFilter & " ORDER BY AI.ASSET_CODE ASC"
         ElseIf Not strAssetGroup = "" And strDepartment = "" Then
             mycommand.CommandText = " SELECT CONVERT(VARCHAR(20),BUY_DATE,103) BUY_DATE, CONVERT(VARCHAR(20),EXPIRE_DATE,103) EXPIRE_DATE, CONVERT(VARCHAR(20),BEGIN_DATE,103) BEGIN_DATE, CONVERT(VARCHAR(20),END_DATE,103) END_DATE,  AI.ASSET_CODE, AI.ASSET_GROUP, AI.ASSET_TYPE, AI.AC_CODE,AG.ASSET_GROUP_DESC,AI.PURCHASE_CODE,AI.MODEL,AI.QTY,AI.PRICE,AI.REF,AI.LIFE,AI.REMARK, AI.CANCEL_FLAG, AI.REPORT_DP_FLAG, AI.LOCATION, AI.TRANS_FLAG, AI.TRANSFER_FROM, AI.TRANSFER_TO, AI.DESTROY_FLAG, AI.CHECK_FLAG " & _
-                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND AI.ASSET_GROUP = @ASSET_GROUP " & strBegin & " ORDER BY AI.ASSET_CODE ASC"
+                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND AI.ASSET_GROUP = @ASSET_GROUP " & buyDateFilter & " ORDER BY AI.ASSET_CODE ASC"
         ElseIf strAssetGroup = "" And Not strDepartment = "" Then
             mycommand.CommandText = " SELECT CONVERT(VARCHAR(20),BUY_DATE,103) BUY_DATE, CONVERT(VARCHAR(20),EXPIRE_DATE,103) EXPIRE_DATE, CONVERT(VARCHAR(20),BEGIN_DATE,103) BEGIN_DATE, CONVERT(VARCHAR(20),END_DATE,103) END_DATE,  AI.ASSET_CODE, AI.ASSET_GROUP, AI.ASSET_TYPE, AI.AC_CODE,AG.ASSET_GROUP_DESC,AI.PURCHASE_CODE,AI.MODEL,AI.QTY,AI.PRICE,AI.REF,AI.LIFE,AI.REMARK, AI.CANCEL_FLAG, AI.REPORT_DP_FLAG, AI.LOCATION, AI.TRANS_FLAG, AI.TRANSFER_FROM, AI.TRANSFER_TO, AI.DESTROY_FLAG, AI.CHECK_FLAG " & _
-                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND SUBSTRING(AI.ASSET_CODE,6,3) = @DEPARTMENT " & strBegin & " ORDER BY AI.ASSET_CODE ASC"
+                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND SUBSTRING(AI.ASSET_CODE,6,3) = @DEPARTMENT " & buyDateFilter & " ORDER BY AI.ASSET_CODE ASC"
         Else
             mycommand.CommandText = " SELECT CONVERT(VARCHAR(20),BUY_DATE,103) BUY_DATE, CONVERT(VARCHAR(20),EXPIRE_DATE,103) EXPIRE_DATE, CONVERT(VARCHAR(20),BEGIN_DATE,103) BEGIN_DATE, CONVERT(VARCHAR(20),END_DATE,103) END_DATE,  AI.ASSET_CODE, AI.ASSET_GROUP, AI.ASSET_TYPE, AI.AC_CODE,AG.ASSET_GROUP_DESC,AI.PURCHASE_CODE,AI.MODEL,AI.QTY,AI.PRICE,AI.REF,AI.LIFE,AI.REMARK, AI.CANCEL_FLAG, AI.REPORT_DP_FLAG, AI.LOCATION, AI.TRANS_FLAG, AI.TRANSFER_FROM, AI.TRANSFER_TO, AI.DESTROY_FLAG, AI.CHECK_FLAG " & _
-                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND AI.ASSET_GROUP = @ASSET_GROUP AND SUBSTRING(AI.ASSET_CODE,6,3) = @DEPARTMENT " & strBegin & " ORDER BY AI.ASSET_CODE ASC"
+                                    " FROM SOLDEVO_ITEM  AI, SOLDEVO_GROUP AG WHERE " & strAccCheck & " SUBSTRING(AI.ASSET_CODE,10,6) = AG.ASSET_GROUP AND AI.ASSET_GROUP = @ASSET_GROUP AND SUBSTRING(AI.ASSET_CODE,6,3) = @DEPARTMENT " & buyDateFilter & " ORDER BY AI.ASSET_CODE ASC"
         End If
         ' Both parameters are always added, even in branches whose SQL does not use them.
         mycommand.Parameters.AddWithValue("@ASSET_GROUP", strAssetGroup)
         mycommand.Parameters.AddWithValue("@DEPARTMENT", strDepartment)
         If TbxBuyDate.Text.Trim <> "" Then
-            mycommand.Parameters.AddWithValue("@BUY_DATE", CStr(convertTH2DB(TbxBuyDate.Text)).Trim().Trim("'"c))
+            mycommand.Parameters.AddWithValue("@BUY_DATE", convertTH2DB(TbxBuyDate.Text).Trim().Trim("'"c))
         End If
 
         dataadapter.SelectCommand = mycommand
