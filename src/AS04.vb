@@ -130,7 +130,7 @@ Public Class AS04
             MsgBox("กรุณาระบุหมวดทรัพย์สินที่ต้องการก่อน")
             Return
         End If
-        Dim TransRpt As New AssetStickerA4
+        Dim stickerRpt As New AssetStickerA4
 
         Try
 
@@ -158,27 +158,27 @@ Public Class AS04
             End If
 
             Dim objDa As New SqlClient.SqlDataAdapter
-            Dim drlo As DataRow
+            Dim blankRow As DataRow
             objDa.SelectCommand = sqlcmd
-            objDa.Fill(TransRpt.DataTable1)
+            objDa.Fill(stickerRpt.DataTable1)
 
             ' Each pass inserts an empty row at index 0, so the first N label positions on the
             ' sheet stay blank. Example: 3 leaves the first three positions blank and the first
             ' asset prints in the fourth. Zero inserts nothing.
             For fi As Integer = 1 To Convert.ToInt32(NudScip.Value)
-                drlo = TransRpt.DataTable1.NewRow
-                TransRpt.DataTable1.Rows.InsertAt(drlo, 0)
+                blankRow = stickerRpt.DataTable1.NewRow
+                stickerRpt.DataTable1.Rows.InsertAt(blankRow, 0)
             Next
 
-            TransRpt.Margins.Left = 59
-            TransRpt.Margins.Right = 61
-            TransRpt.Margins.Top = 10
-            TransRpt.Margins.Bottom = 0
+            stickerRpt.Margins.Left = 59
+            stickerRpt.Margins.Right = 61
+            stickerRpt.Margins.Top = 10
+            stickerRpt.Margins.Bottom = 0
 
             ' The blank rows count here, so with a skip above zero the preview opens even when the
             ' query matched no asset.
-            If TransRpt.DataTable1.Rows.Count > 0 Then
-                TransRpt.ShowPreviewDialog()
+            If stickerRpt.DataTable1.Rows.Count > 0 Then
+                stickerRpt.ShowPreviewDialog()
             Else
                 MsgBox("ไม่มีทรัพย์สินใดๆ ตามข้อมูลที่ระบุ")
             End If
@@ -198,21 +198,21 @@ Public Class AS04
     ''' </summary>
     Private Sub BtnPrintA4Cont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrintA4Cont.Click
 
-        Dim TransRpt As New AssetStickerA4
+        Dim stickerRpt As New AssetStickerA4
 
         For Each dr As DataRow In Me.DataTable1.Rows
-            TransRpt.DataTable1.ImportRow(dr)
+            stickerRpt.DataTable1.ImportRow(dr)
         Next
-        TransRpt.DataTable1 = Me.DataTable1
+        stickerRpt.DataTable1 = Me.DataTable1
 
         ' These margins match BtnPrintA4_Click, so both A4 paths lay out labels the same way.
-        TransRpt.Margins.Left = 59
-        TransRpt.Margins.Right = 61
-        TransRpt.Margins.Top = 10
-        TransRpt.Margins.Bottom = 0
+        stickerRpt.Margins.Left = 59
+        stickerRpt.Margins.Right = 61
+        stickerRpt.Margins.Top = 10
+        stickerRpt.Margins.Bottom = 0
 
-        If TransRpt.DataTable1.Rows.Count > 0 Then
-            TransRpt.ShowPreviewDialog()
+        If stickerRpt.DataTable1.Rows.Count > 0 Then
+            stickerRpt.ShowPreviewDialog()
         Else
             MsgBox("ยังไม่ได้กำหนดรายการที่ต้องการพิมพ์")
         End If
@@ -274,7 +274,7 @@ Public Class AS04
     ''' a preview.
     ''' </summary>
     Private Sub BtnPreviewDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPreviewDefault.Click
-        Dim TransRpt As AssetSticker = New AssetSticker
+        Dim stickerRpt As AssetSticker = New AssetSticker
 
         Try
             sqlconn.Open()
@@ -299,9 +299,9 @@ Public Class AS04
 
             Dim objDa As New SqlClient.SqlDataAdapter
             objDa.SelectCommand = sqlcmd
-            objDa.Fill(TransRpt.DataTable1)
+            objDa.Fill(stickerRpt.DataTable1)
 
-            TransRpt.ShowPreviewDialog()
+            stickerRpt.ShowPreviewDialog()
 
         Catch ex As Exception
             MsgBox(ex.Message)
