@@ -24,15 +24,15 @@ Public Class loginForm
     End Sub
 
     Private Sub setServerList()
-        Dim iiiName As Integer
+        Dim serverNo As Integer
 
         serverList = assetModule.getServerList
         cmbServerList.Properties.Items.Clear()
         If serverList.Count = 0 Then
             Exit Sub
         End If
-        For Each iiiName In serverList
-            cmbServerList.Properties.Items.Add(objIniFile.GetString("DATABASE_" & iiiName.ToString("00"), "DESCRIPTION", ""))
+        For Each serverNo In serverList
+            cmbServerList.Properties.Items.Add(objIniFile.GetString("DATABASE_" & serverNo.ToString("00"), "DESCRIPTION", ""))
         Next
         cmbServerList.SelectedIndex = 0
     End Sub
@@ -131,21 +131,21 @@ Public Class loginForm
     End Sub
 
     Private Function setServer() As Boolean
-        Dim iiiIndex As Integer
+        Dim serverNo As Integer
         Dim rev As Boolean = False
 
         If cmbServerList.SelectedIndex <> -1 Then
             Dim oIni As New IniFile(iniPath)
             If serverList.Count > 0 Then
-                iiiIndex = serverList(cmbServerList.SelectedIndex)
+                serverNo = serverList(cmbServerList.SelectedIndex)
             End If
 
-            CFDescription = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DESCRIPTION", "")
-            CFDataSource = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATASOURCE", "dbserver.example")
-            CFDatabase = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATABASE_ACCOUNT", "CS_ACCOUNT_EVDANO")
-            CFFactoryDatabase = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "DATABASE_FACTORY", "AlviRex_EVDANO")
-            CFUser = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLUSER", "")
-            CFPassword = oIni.GetString("DATABASE_" & iiiIndex.ToString("00"), "SQLPASSWD", "")
+            CFDescription = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "DESCRIPTION", "")
+            CFDataSource = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "DATASOURCE", "dbserver.example")
+            CFDatabase = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "DATABASE_ACCOUNT", "CS_ACCOUNT_EVDANO")
+            CFFactoryDatabase = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "DATABASE_FACTORY", "AlviRex_EVDANO")
+            CFUser = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "SQLUSER", "")
+            CFPassword = oIni.GetString("DATABASE_" & serverNo.ToString("00"), "SQLPASSWD", "")
             rev = True
         Else
             msgErr("กรุณาเลือก Server ก่อน")
