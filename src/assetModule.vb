@@ -42,9 +42,8 @@ Module assetModule
     End Function
 
     Function convertTH2DB(ByVal inputDate As String) As String
-        Dim THDate As String = ""
         If inputDate = "" Then
-            Return THDate
+            Return ""
         End If
 
         Dim gDate() As String = inputDate.Split("/")
@@ -121,7 +120,7 @@ Module assetModule
         If autoFlag.ToUpper = "TRUE" Then
             For index = 0 To numOfServer - 1
                 For Each ipAddress As String In localIPAddress
-                    ipSet = ipAddress.ToString.Substring(0, ipAddress.ToString.LastIndexOf("."))
+                    ipSet = ipAddress.Substring(0, ipAddress.LastIndexOf("."))
                     ' Server sections are numbered DATABASE_01, DATABASE_02 and so on, so server 1
                     ' reads DATABASE_01; a section without IPFORMAT is compared against 192.168.1.
                     If cfgFILE.GetString("DATABASE_" & (index + 1).ToString("00"), "IPFORMAT", "192.168.1") = ipSet Then
@@ -167,13 +166,11 @@ Module assetModule
     End Sub
 
     Function msgQA(ByVal inputMsg As String) As DialogResult
-        Dim userResult As DialogResult = MessageBox.Show(inputMsg, "ยืนยัน", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        Return userResult
+        Return MessageBox.Show(inputMsg, "ยืนยัน", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     End Function
 
     Function getSqlConnectionStr() As String
-        Dim connectionStr As String = "workstation id=" + CFDataSource + ";packet size=4096;user id=" + CFUser + ";Password=YOUR_PASSWORD;data source=" + CFDataSource + ";persist security info=False;initial catalog=" + CFDatabase
-        Return connectionStr
+        Return "workstation id=" + CFDataSource + ";packet size=4096;user id=" + CFUser + ";Password=YOUR_PASSWORD;data source=" + CFDataSource + ";persist security info=False;initial catalog=" + CFDatabase
     End Function
 
     '######################################################
