@@ -271,7 +271,6 @@ Public Class AS01
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim selectedIndices As List(Of Integer)
-        Dim strSel As String
         Dim i As Int32
 
         ' Only selected rows are added. Codes already in the list are skipped, so clicking again
@@ -279,7 +278,6 @@ Public Class AS01
         If Me.GridView1.SelectedRowsCount >= 1 Then
 
             selectedIndices = New List(Of Int32)
-            strSel = ""
             For i = 0 To Me.GridView1.SelectedRowsCount - 1
                 ' Negative row handles are not data rows, so they are left out before GetDataRow
                 ' is called.
@@ -328,7 +326,6 @@ Public Class AS01
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Dim selectedIndices As List(Of Integer)
         Dim selectedItems As List(Of String)
-        Dim strSel As String
         Dim i As Int32
         Dim currentIndex As Int32
         Dim currentItem As String
@@ -339,7 +336,6 @@ Public Class AS01
 
                 selectedItems = New List(Of String)
                 selectedIndices = New List(Of Int32)
-                strSel = ""
                 For i = 0 To transferList.SelectedIndices.Count - 1
                     selectedIndices.Add(transferList.SelectedIndices(i))
                 Next

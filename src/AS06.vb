@@ -88,12 +88,9 @@ Public Class AS06
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         Dim QA As String
         Dim isCompleted As Boolean
-        Dim iFirst As Integer
-        Dim iFinish As Integer
         Dim numRecProcessed As Integer
 
         Dim sqlTrans As SqlTransaction
-        Dim isDepreProcessSuccess As Boolean
 
         ' Only emptiness is checked here. The period order is checked when the date box loses
         ' focus.
@@ -116,8 +113,6 @@ Public Class AS06
             isCompleted = True
             btnUpdate.Enabled = False
             '---------------------------------------------------------------------------
-            iFirst = 0
-            iFinish = 0
             numRecProcessed = 0
             '---------------------------------------------------------------------------
             If DataTable1.Rows.Count > 0 Then
@@ -205,7 +200,6 @@ Public Class AS06
 
                             sqlTrans.Commit()
                             lblRecord.Text = "เสร็จสิ้นการประมวลผล"
-                            isDepreProcessSuccess = True
 
                         Catch ex As Exception
                             sqlTrans.Rollback()
@@ -224,12 +218,6 @@ Public Class AS06
 
 
     Private Sub btnTestDepre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestDepre.Click
-
-        Dim isCompleted As Boolean = True
-        Dim iFirst As Integer = 0
-        Dim iFinish As Integer = 0
-        Dim numRecProcessed As Integer = 0
-        Dim isDepreProcessSuccess As Boolean = False
 
         If DataTable1.Rows.Count > 0 Then
             ' The preview is opened only when eligible rows exist. Neither the listed rows nor the

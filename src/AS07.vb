@@ -99,7 +99,6 @@ Public Class AS07
         Try
 
             For Each row As DataRow In DataTable1.Rows
-                Dim tempStr As String = ""
                 ' A row with neither a destination nor a cancel mark stops the whole save.
                 If row("TRANSFER_TO").ToString.Trim = "" And row("CANCEL").ToString.Trim = "" Then
                     msgErr("ในรายการที่ " & n & " หากไม่เช็คยกเลิกการโอน ต้องกรอกแผนกปลายทางของทรัพย์สินด้วย")
