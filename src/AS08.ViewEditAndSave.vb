@@ -150,19 +150,15 @@ Partial Public Class AS08
         TbxTotalDepre.EditValue = total
     End Sub
 
-    Private saveSucceeded As Boolean
-
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         CAL_Total_Depre()
-        SaveData()
         ' LoadDetail runs only when SaveData succeeds, so grid edits are kept when the save
         ' fails.
-        If saveSucceeded Then LoadDetail()
+        If SaveData() Then LoadDetail()
 
     End Sub
 
-    Private Sub SaveData()
-        saveSucceeded = False
+    Private Function SaveData() As Boolean
         Try
             sqlconn.Open()
             Dim sqlCmd As SqlCommand
@@ -223,13 +219,13 @@ Partial Public Class AS08
                 sqlCmd.ExecuteNonQuery()
             Next
             sqlTran.Commit()
-            saveSucceeded = True
+            SaveData = True
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
         End Try
-    End Sub
+    End Function
 
 End Class
