@@ -242,7 +242,7 @@ Partial Public Class mainMenu
                     & " CONVERT(VARCHAR(10),END_DATE,103) END_DATE, " _
                     & " CONVERT(VARCHAR(10),TRANS_DATE,103) TRANS_DATE, " _
                     & " AI.ASSET_CODE, AI.ASSET_GROUP, AI.ASSET_TYPE, " _
-                    & " AI.AC_CODE, AG.ASSET_GROUP_DESC, AI.PURCHASE_CODE, " _
+                    & " AI.AC_CODE, AI.DESCRIPTION, AI.PURCHASE_CODE, " _
                     & " AI.MODEL, AI.QTY, AI.PRICE, AI.REF, AI.LIFE, AI.REMARK, " _
                     & " AI.CANCEL_FLAG, AI.REPORT_DP_FLAG, AI.LOCATION, " _
                     & " AI.TRANS_FLAG, AI.TRANSFER_FROM, AI.TRANSFER_TO, AI.DESTROY_FLAG, " _
@@ -261,7 +261,7 @@ Partial Public Class mainMenu
                     If changeAssetCode = True Then TbxAssetCode.Text = rd("ASSET_CODE").ToString
                     TbxACCode.Text = rd("AC_CODE").ToString
                     TbxPurchaseCode.Text = rd("PURCHASE_CODE").ToString
-                    TbxDesc.Text = rd("ASSET_GROUP_DESC").ToString
+                    TbxDesc.Text = rd("DESCRIPTION").ToString
                     TbxModel.Text = rd("MODEL").ToString
                     TbxQty.Text = rd("QTY").ToString
                     TbxPrice.Text = rd("PRICE").ToString
