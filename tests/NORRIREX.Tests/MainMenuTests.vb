@@ -48,11 +48,11 @@ Public Class MainMenuTests
         Assert.Equal("12000.00", menu.TbxPrice.Text)
         Assert.Equal("โต๊ะตัวที่ 1", menu.TbxDesc.Text)
         Assert.Equal("โต๊ะตัวที่ 1", menu.GridView1.GetRowCellValue(0, "ASSET_GROUP_DESC"))
-        Assert.Equal({"ข้อมูลทั้งตารางถูกบันทึกเรียบร้อย"}, Messages(Sub() menu.btnSaveAll.PerformClick()))
-        Assert.Equal("โต๊ะตัวที่ 1", Scalar("SELECT DESCRIPTION FROM SOLDEVO_ITEM WHERE ASSET_CODE = '2412-A01-TST001-0001'"))
         Assert.Equal("01/12/2024", menu.TbxBuyDate.Text)
         Assert.Equal("30/11/2029", menu.TbxExpireDate.Text)
         Assert.Equal("20.00", menu.tbxRATE.Text)
+        Assert.Equal({"ข้อมูลทั้งตารางถูกบันทึกเรียบร้อย"}, Messages(Sub() menu.btnSaveAll.PerformClick()))
+        Assert.Equal("โต๊ะตัวที่ 1", Scalar("SELECT DESCRIPTION FROM SOLDEVO_ITEM WHERE ASSET_CODE = '2412-A01-TST001-0001'"))
     End Sub
 
     <Fact>
